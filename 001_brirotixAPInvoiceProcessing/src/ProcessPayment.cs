@@ -118,5 +118,31 @@ namespace _brirotix_AP_InvoiceProcessing
             // activity returned as the implementation.
             return ((System.Activities.Statements.Sequence)(this.Init(n1, "Sequence_1")));
         }
+
+
+        internal System.Collections.Generic.Dictionary<object, string> ConstructorIdRefDictionary { get; set; }
+
+        /// <summary>
+        /// Registers a node created during construction under its ID; duplicates throw, as
+        /// Dictionary.Add does.
+        /// </summary>
+        private object InitFromConstructor(object node, string idRef)
+        {
+            this.ConstructorIdRefDictionary.Add(node, idRef);
+            return node;
+        }
+
+
+        internal System.Collections.Generic.Dictionary<object, string> IdRefDictionary { get; set; }
+
+        /// <summary>
+        /// Records a node's ID for the current build and returns the same node so it can be used
+        /// inline.
+        /// </summary>
+        private object Init(object node, string idRef)
+        {
+            this.IdRefDictionary.Add(node, idRef);
+            return node;
+        }
     }
 }

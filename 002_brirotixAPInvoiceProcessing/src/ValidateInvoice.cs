@@ -56,11 +56,11 @@ namespace _brirotix_AP_InvoiceProcessing
             "System.ComponentModel.Primitives", "UiPath.CodedWorkflows"
         };
 
-        [Category("Input")]
-        public InArgument<ILocalResource> invoiceToValidate { get; set; }
-
         [Category("Output")]
         public OutArgument<IDocumentData<Invoices>> extractedData { get; set; }
+
+        [Category("Input")]
+        public InArgument<ILocalResource> invoiceToValidate { get; set; }
 
         public ValidateInvoice()
         {
@@ -74,6 +74,7 @@ namespace _brirotix_AP_InvoiceProcessing
             // The activity tree is built lazily by the runtime through this delegate, so the child
             // activities are not created in the constructor.
             Implementation = GetImplementation;
+            CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_5286.ValidateInvoice_Expressions(this));
         }
 
         private Activity GetImplementation()

@@ -13,17 +13,17 @@ namespace _brirotix_AP_InvoiceProcessing
     public class ExtractInvoiceData : global::System.Activities.Activity
     {
         /// <summary>
+        /// This receives the typed invoice fields produced by the extraction step.
+        /// </summary>
+        [global::System.ComponentModel.CategoryAttribute("Output")]
+        public OutArgument<global::UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.IDocumentData<global::UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices>> out_extractedData { get; set; }
+
+        /// <summary>
         /// This is the cloud-drive invoice to extract from. It is read twice: once as the
         /// extraction input and once to make the local copy.
         /// </summary>
         [global::System.ComponentModel.CategoryAttribute("Input")]
         public InArgument<global::UiPath.MicrosoftOffice365.Files.Models.O365DriveRemoteItem> in_invoiceFile { get; set; }
-
-        /// <summary>
-        /// This receives the typed invoice fields produced by the extraction step.
-        /// </summary>
-        [global::System.ComponentModel.CategoryAttribute("Output")]
-        public OutArgument<global::UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.IDocumentData<global::UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices>> out_extractedData { get; set; }
 
         /// <summary>
         /// This receives a local copy of the input file for later steps. It is set only when

@@ -14,6 +14,7 @@ namespace _brirotix_AP_InvoiceProcessing
 
 
     using System.Diagnostics;
+    using Activity = System.Activities.Activity;
 
 
 

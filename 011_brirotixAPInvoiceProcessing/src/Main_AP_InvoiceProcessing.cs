@@ -1,3 +1,6 @@
+using System.Activities;
+using System.Collections.Generic;
+
 namespace _brirotix_AP_InvoiceProcessing
 {
     /// <summary>
@@ -326,5 +329,29 @@ namespace _brirotix_AP_InvoiceProcessing
             // compiled form.
             System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_c8d3.Main_AP_InvoiceProcessing_Expressions(this));
         }
+
+        #region Properties
+
+        private object InitFromConstructor(object node, string idRef)
+        {
+            // Dictionary.Add throws when the same node is registered twice, and on a null node.
+            ConstructorIdRefDictionary.Add(node, idRef);
+            // Returns the node so registration can wrap an expression inline.
+            return node;
+        }
+
+
+        internal Dictionary<object, string> IdRefDictionary
+        {
+            get;
+            set;
+        }
+        private object Init(object node, string idRef)
+        {
+            IdRefDictionary.Add(node, idRef);
+            return node;
+        }
+
+        #endregion
     }
 }
