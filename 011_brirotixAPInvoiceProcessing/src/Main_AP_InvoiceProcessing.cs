@@ -1,5 +1,20 @@
 using System.Activities;
+using System.Activities.Statements;
 using System.Collections.Generic;
+using Microsoft.VisualBasic.Activities;
+using UiPath.Core;
+using UiPath.Core.Activities;
+using UiPath.IntegrationService.Activities.Runtime.Activities;
+using UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction;
+using UiPath.IntelligentOCR.StudioWeb.Activities.DataValidation;
+using UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle;
+using UiPath.MicrosoftOffice365.Activities.Mail;
+using UiPath.MicrosoftOffice365.Files.Models;
+using UiPath.MicrosoftOffice365.Mail.Models;
+using UiPath.MicrosoftOffice365.Models;
+using UiPath.Persistence.Activities;
+using UiPath.Persistence.Activities.ExternalTask;
+using UiPath.Platform.ResourceHandling;
 
 namespace _brirotix_AP_InvoiceProcessing
 {
@@ -15,12 +30,6 @@ namespace _brirotix_AP_InvoiceProcessing
     {
         
         /// <summary>
-        /// UiPath Event Connector
-        /// </summary>
-        [System.ComponentModel.CategoryAttribute("Input")]
-        public System.Activities.InArgument<string> UiPathEventConnector { get; set; }
-        
-        /// <summary>
         /// UiPath Event
         /// </summary>
         [System.ComponentModel.CategoryAttribute("Input")]
@@ -33,16 +42,22 @@ namespace _brirotix_AP_InvoiceProcessing
         public System.Activities.InArgument<string> UiPathEventObjectType { get; set; }
         
         /// <summary>
-        /// UiPath Event: Object ID
+        /// UiPath Event Connector
         /// </summary>
         [System.ComponentModel.CategoryAttribute("Input")]
-        public System.Activities.InArgument<string> UiPathEventObjectId { get; set; }
+        public System.Activities.InArgument<string> UiPathEventConnector { get; set; }
         
         /// <summary>
         /// UiPath Event: Additional Data
         /// </summary>
         [System.ComponentModel.CategoryAttribute("Input")]
         public System.Activities.InArgument<string> UiPathAdditionalEventData { get; set; }
+        
+        /// <summary>
+        /// UiPath Event: Object ID
+        /// </summary>
+        [System.ComponentModel.CategoryAttribute("Input")]
+        public System.Activities.InArgument<string> UiPathEventObjectId { get; set; }
         
         /// <summary>
         /// Refers to the resource file that has localized values
@@ -328,6 +343,204 @@ namespace _brirotix_AP_InvoiceProcessing
             // class and the body fall out of step, the runtime cannot match an expression to its
             // compiled form.
             System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_c8d3.Main_AP_InvoiceProcessing_Expressions(this));
+        }
+
+        /// <summary>
+        /// Builds the process: the trigger's invoice file is extracted, sent down the validation-task path or the
+        /// vendor-correction path, checked against the vendor data, routed for approval, matched, reviewed in a
+        /// validation action, created in Coupa, paid and wrapped up. Variable order is the slot order of the
+        /// compiled root's data contexts; each expression text is one that the root serves.
+        /// </summary>
+        private Activity GetImplementation()
+        {
+            this.IdRefDictionary = new Dictionary<object, string>(this.ConstructorIdRefDictionary);
+            var main = new Sequence { DisplayName = "Main_AP_InvoiceProcessing" };
+            foreach (var variable in new Variable[]
+            {
+                new Variable<QueueItem> { Name = "transactionItem" },
+                new Variable<IDocumentData<Invoices>> { Name = "extractedData" },
+                new Variable<string> { Name = "accountName" },
+                new Variable<string> { Name = "vendorInCoupa" },
+                new Variable<bool> { Name = "validationResult" },
+                new Variable<bool> { Name = "discrepanciesIdentified" },
+                new Variable<O365DriveRemoteItem> { Name = "invoiceFile" },
+                new Variable<ILocalResource> { Name = "updatedInvoiceFile" },
+                new Variable<ExternalTaskData> { Name = "taskObjectOutput" },
+                new Variable<ExternalTaskData> { Name = "taskObjectOutput_1" },
+                new Variable<ExternalTaskData> { Name = "taskObjectOutput_4" },
+                new Variable<ExternalTaskData> { Name = "taskObjectOutput_5" },
+                new Variable<string> { Name = "approvalHR" },
+                new Variable<string> { Name = "approvalSimple" },
+                new Variable<string> { Name = "approvalFinance" },
+                new Variable<Office365Message> { Name = "email" },
+                new Variable<Office365Message> { Name = "email_1" },
+                new Variable<Office365Message> { Name = "emailFromVendor" },
+                new Variable<ExternalTaskData> { Name = "taskObjectOutput_3" },
+                new Variable<ExternalTaskData> { Name = "taskObjectOutput_2" },
+                new Variable<ExternalTaskData> { Name = "taskObjectOutput_6" },
+                new Variable<bool> { Name = "validationPath", Default = new VisualBasicValue<bool>("New Random().Next(0, 2) = 1") },
+            })
+            {
+                main.Variables.Add(variable);
+            }
+            var steps = new List<Activity>
+            {
+                new GetEventFile
+                {
+                    UiPathEvent = Value<string>("UiPathEvent"),
+                    UiPathEventObjectType = Value<string>("UiPathEventObjectType"),
+                    UiPathEventConnector = Value<string>("UiPathEventConnector"),
+                    File = Reference<O365DriveRemoteItem>("invoiceFile"),
+                    UiPathEventObjectId = Value<string>("UiPathEventObjectId"),
+                    DisplayName = "Get Invoice From Event",
+                },
+                InvokeWorkflow("ExtractInvoiceData.xaml",
+                    ("out_extractedData", Reference<IDocumentData<Invoices>>("extractedData")),
+                    ("in_invoiceFile", Value<O365DriveRemoteItem>("invoiceFile")),
+                    ("out_updatedInvoiceFile", Reference<ILocalResource>("updatedInvoiceFile"))),
+                new If { Condition = Value<bool>("validationPath"), Then = Scope<ExternalTaskData>("taskOutput", "Validation Task", TaskSteps("taskOutput", "Validate the extracted invoice data", "ap.clerk", "Check the fields against the invoice file", null)) },
+                new If
+                {
+                    Condition = Value<bool>("validationPath = False"),
+                    Then = Steps("Vendor Correction",
+                        new SendMail { To = "vendor@example.com", Subject = "Invoice correction needed", Body = "Please reply with the corrected invoice attached.", DisplayName = "Mail Vendor" },
+                        new WaitForReply { Subject = "Invoice correction needed", Reply = Reference<Office365Message>("emailFromVendor"), DisplayName = "Wait For Vendor Reply" },
+                        Scope<O365AttachmentLocalItem[]>("attachments", "Take Corrected Invoice",
+                            new DownloadAttachments { Email = Value<Office365Message>("emailFromVendor"), Attachments = Reference<O365AttachmentLocalItem[]>("attachments") },
+                            new Assign { To = Reference<ILocalResource>("updatedInvoiceFile"), Value = Value<ILocalResource>("attachments.FirstOrDefault.ToLocalResource") },
+                            new Assign { To = Reference<bool>("validationPath"), Value = Value<bool>("Not validationPath") }),
+                        InvokeWorkflow("ValidateInvoice.xaml",
+                            ("extractedData", Reference<IDocumentData<Invoices>>("extractedData")),
+                            ("invoiceToValidate", Value<ILocalResource>("updatedInvoiceFile")))),
+                },
+                new Assign { To = Reference<string>("vendorInCoupa"), Value = new InArgument<string>("COUPA-VENDOR-1"), DisplayName = "Vendor In Coupa" },
+                new Assign { To = Reference<string>("accountName"), Value = new InArgument<string>("AP-2000"), DisplayName = "Account Name" },
+                new If { Condition = Value<bool>("validationPath"), Then = Scope<ExternalTaskData>("taskOutput", "Confirmation Task", TaskSteps("taskOutput", "Confirm the invoice for processing", "ap.reviewer", "The invoice passed validation", null)) },
+                InvokeWorkflow("ValidateVendorDataCoupa.xaml",
+                    ("out_validationResult", Reference<bool>("validationResult")),
+                    ("in_extractedData", Value<IDocumentData<Invoices>>("extractedData")),
+                    ("in_vendorName", Value<string>("vendorInCoupa"))),
+                new If
+                {
+                    Condition = Value<bool>("Not validationResult"),
+                    Then = Scope<CreatedValidationAction<Invoices>>("validationTask", "Vendor Data Task",
+                        TaskSteps("taskObjectOutput", Value<string>("String.Format(\"Vendor {0} of invoice {1} does not match Coupa vendor {2}\", extractedData.Data.VendorName, extractedData.Data.InvoiceNumber, vendorInCoupa)"), "vendor.master", "Compare the vendor data in Coupa", null)),
+                },
+                new SendMail
+                {
+                    To = "ap-team@example.com",
+                    Subject = Value<string>("String.Format(\"Invoice {0} from {1} sent for approval\", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName)"),
+                    Body = Value<string>("String.Format(\"Invoice {0} from {1}, total {2}, goes to approval.\", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName, extractedData.Data.TotalAmount)"),
+                    DisplayName = "Mail AP Team",
+                },
+                Scope<string>("approvalLevel", "Approval Routing",
+                    new Assign { To = Reference<string>("approvalLevel"), Value = Value<string>("If(extractedData.Data.TotalAmount Is Nothing OrElse extractedData.Data.TotalAmount.Value.GetValueOrDefault() >= 10000, \"Finance\", If(extractedData.Data.TotalAmount.Value.GetValueOrDefault() >= 1000, \"HR\", \"Simple\"))") },
+                    new If
+                    {
+                        Condition = Value<bool>("approvalLevel <> \"Finance\""),
+                        Then = new If
+                        {
+                            Condition = Value<bool>("approvalLevel = \"HR\""),
+                            Then = Approval("approvalTaskHR", "HR Approval", "String.Format(\"HR approval of invoice {0} from {1}, total {2}\", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName, extractedData.Data.TotalAmount)", "hr.approver", "approvalHR"),
+                            Else = Approval("approvalTaskSimple", "Simple Approval", "String.Format(\"Approval of invoice {0} from {1}, total {2}\", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName, extractedData.Data.TotalAmount)", "approver", "approvalSimple"),
+                        },
+                        Else = Approval("approvalTaskFinance", "Finance Approval", "String.Format(\"Finance approval of invoice {0} from {1}, total {2}\", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName, extractedData.Data.TotalAmount)", "finance.approver", "approvalFinance"),
+                    },
+                    new WriteLine { Text = Value<string>("\"Invoice approval (\" & approvalLevel & \"): \" & approvalHR & approvalSimple & approvalFinance") }),
+            };
+            steps.AddRange(TaskSteps("taskObjectOutput_2", Value<string>("String.Format(\"Two-way match of invoice {0} from {1}, total {2}\", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName, extractedData.Data.TotalAmount)"), "ap.clerk", "Match the invoice against the purchase order", null));
+            steps.Add(new If
+            {
+                Condition = Value<bool>("discrepanciesIdentified OrElse Not validationResult"),
+                Then = Steps("Discrepancies",
+                    new SendMail
+                    {
+                        To = "vendor@example.com",
+                        Subject = Value<string>("String.Format(\"Discrepancies in invoice {0}\", extractedData.Data.InvoiceNumber)"),
+                        Body = Value<string>("String.Format(\"Invoice {0} from {1}, total {2}, does not match the vendor data in Coupa ({3}).\", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName, extractedData.Data.TotalAmount, vendorInCoupa)"),
+                        DisplayName = "Mail Vendor Discrepancies",
+                    },
+                    Scope<ExternalTaskData>("discrepanciesOutput", "Discrepancy Task",
+                        TaskSteps("discrepanciesOutput", Value<string>("String.Format(\"Resolve discrepancies of invoice {0} from {1}\", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName)"), "ap.clerk", null, null))),
+            });
+            steps.AddRange(TaskSteps("taskObjectOutput_4", "Approve the payment of the invoice", "finance.approver", "Payment follows the approval", null));
+            steps.Add(Scope<CreatedValidationAction<Invoices>>("createdDocumentValidationTask", "Document Validation",
+                new CreateValidationAction<Invoices>
+                {
+                    ValidationAction = Reference<CreatedValidationAction<Invoices>>("createdDocumentValidationTask"),
+                    ActionTitle = Value<string>("\"Review Invoice \" & invoiceFile.FullName"),
+                    DocumentData = Value<IDocumentData<Invoices>>("extractedData"),
+                },
+                new AssignTask { TaskId = Value<long>("createdDocumentValidationTask.ActionData.Id.Value"), UserNameOrEmail = "ap.reviewer" },
+                new AddTaskComment { TaskId = Value<long>("createdDocumentValidationTask.ActionData.Id.Value"), Comment = "Review the extracted fields" },
+                new WaitForValidationActionAndResume<Invoices> { ValidationAction = Value<CreatedValidationAction<Invoices>>("createdDocumentValidationTask") }));
+            steps.Add(InvokeWorkflow("CreateInvoiceInCoupa.xaml"));
+            steps.Add(InvokeWorkflow("ProcessPayment.xaml"));
+            steps.Add(InvokeWorkflow("WrapUpProcessing.xaml"));
+            foreach (var step in steps)
+            {
+                main.Activities.Add(step);
+            }
+            return (Activity)this.Init(main, "Sequence_1");
+        }
+
+        private static InArgument<T> Value<T>(string expressionText) => new VisualBasicValue<T>(expressionText);
+
+        private static OutArgument<T> Reference<T>(string expressionText) => new OutArgument<T>(new VisualBasicReference<T>(expressionText));
+
+        private static Activity Steps(string displayName, params Activity[] activities) => Scope(displayName, null, activities);
+
+        /// <summary>A sequence that declares one variable: a scope of its own for the compiled root.</summary>
+        private static Activity Scope<T>(string variable, string displayName, params Activity[] activities) => Scope(displayName, new Variable<T> { Name = variable }, activities);
+
+        private static Activity Scope(string displayName, Variable variable, Activity[] activities)
+        {
+            var sequence = new Sequence { DisplayName = displayName };
+            if (variable != null)
+            {
+                sequence.Variables.Add(variable);
+            }
+            foreach (var activity in activities)
+            {
+                sequence.Activities.Add(activity);
+            }
+            return sequence;
+        }
+
+        private static Activity Approval(string task, string displayName, string title, string approver, string outcome) =>
+            Scope<ExternalTaskData>(task, displayName, TaskSteps(task, Value<string>(title), approver, null, outcome));
+
+        /// <summary>
+        /// Creates a task into <paramref name="task"/>, assigns it, comments on it when a comment is given, and waits
+        /// for its outcome.
+        /// </summary>
+        private static Activity[] TaskSteps(string task, InArgument<string> title, string assignee, string comment, string outcome)
+        {
+            var steps = new List<Activity>
+            {
+                new CreateExternalTask
+                {
+                    TaskObject = Reference<ExternalTaskData>(task),
+                    Title = title,
+                },
+                new AssignTask { TaskId = Value<long>(task + ".Id.Value"), UserNameOrEmail = assignee },
+            };
+            if (comment != null)
+            {
+                steps.Add(new AddTaskComment { TaskId = Value<long>(task + ".Id.Value"), Comment = comment });
+            }
+            steps.Add(new WaitForExternalTaskAndResume { TaskInput = Value<ExternalTaskData>(task), TaskAction = outcome == null ? null : Reference<string>(outcome) });
+            return steps.ToArray();
+        }
+
+        private static InvokeWorkflowFile InvokeWorkflow(string workflowFileName, params (string Name, Argument Argument)[] arguments)
+        {
+            var invoke = new InvokeWorkflowFile { WorkflowFileName = workflowFileName, DisplayName = "Invoke " + workflowFileName };
+            foreach (var argument in arguments)
+            {
+                invoke.Arguments.Add(argument.Name, argument.Argument);
+            }
+            return invoke;
         }
 
         #region Properties

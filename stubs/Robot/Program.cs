@@ -4,8 +4,12 @@ using System;
 using System.Activities;
 using System.Collections.Generic;
 using System.ComponentModel;
+using System.IO;
 using System.Linq;
+using Newtonsoft.Json;
 using UiPath.Core.Activities;
+using UiPath.IntegrationService.Activities.Runtime.Activities;
+using UiPath.IntegrationService.Activities.SWEntities.C2AAC668FCD_teams_sub_channels_sub_messages_Trigger.Bundle;
 using UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction;
 using UiPath.MicrosoftOffice365.Files.Models;
 using UiPath.Platform.ResourceHandling;
@@ -15,12 +19,12 @@ namespace Robot
 {
     public static class Program
     {
-        /// <summary>Usage: Robot &lt;Workflow.xaml&gt; [name=value ...]. Exits 0 when the workflow ran to its end.</summary>
+        /// <summary>Usage: Robot &lt;Workflow.xaml&gt; [name=value ...] [--trigger=payload.json]. Exits 0 when the workflow ran to its end.</summary>
         public static int Main(string[] args)
         {
             if (args.Length == 0)
             {
-                Console.Error.WriteLine("usage: Robot <Workflow.xaml> [name=value ...]");
+                Console.Error.WriteLine("usage: Robot <Workflow.xaml> [name=value ...] [--trigger=payload.json]");
                 return 2;
             }
             InvokeWorkflowFile.WorkflowFileResolver = FileMap.MapFilePathToActivity;
@@ -32,7 +36,7 @@ namespace Robot
             }
             var arguments = WorkflowInvoker.GetArguments(workflow);
             var inputs = new Dictionary<string, object>();
-            foreach (var pair in args.Skip(1))
+            foreach (var pair in args.Skip(1).SelectMany(a => a.StartsWith(TriggerOption) ? TriggerInputs(a.Substring(TriggerOption.Length)) : new[] { a }))
             {
                 int eq = pair.IndexOf('=');
                 var name = eq < 0 ? pair : pair.Substring(0, eq);
@@ -59,6 +63,27 @@ namespace Robot
             }
         }
 
+        private const string TriggerOption = "--trigger=";
+
+        /// <summary>
+        /// A Teams channel-message payload as the trigger event: the connector service records the files its
+        /// attachments name, and the event arguments become the workflow's inputs.
+        /// </summary>
+        private static string[] TriggerInputs(string payloadFile)
+        {
+            var payload = File.ReadAllText(payloadFile);
+            var message = JsonConvert.DeserializeObject<teams_sub_channels_sub_messages_Trigger>(payload, new JsonSerializerSettings { DateParseHandling = DateParseHandling.None });
+            ConnectorEventObjects.Record(message.id, message.attachments?.Select(a => a.name).ToArray() ?? Array.Empty<string>());
+            return new[]
+            {
+                "UiPathEventConnector=uipath-microsoft-teams",
+                "UiPathEvent=CREATED",
+                "UiPathEventObjectType=channels/messages",
+                "UiPathEventObjectId=" + message.id,
+                "UiPathAdditionalEventData=" + payload,
+            };
+        }
+
         /// <summary>A typed input from its text: a file path for resources, a path inside the drive folder for a drive item.</summary>
         private static object Convert(string text, Type type)
         {
@@ -71,12 +96,7 @@ namespace Robot
         private static string Format(object value)
         {
             var dataType = value?.GetType().GetInterfaces().FirstOrDefault(i => i.IsGenericType && i.GetGenericTypeDefinition() == typeof(IDocumentData<>));
-            if (dataType == null) return value?.ToString() ?? "(null)";
-            var data = dataType.GetProperty(nameof(IDocumentData<object>.Data)).GetValue(value);
-            return string.Concat(data.GetType().GetProperties()
-                .Select(p => (p.Name, Value: p.GetValue(data)))
-                .Where(f => f.Value is not null && !(f.Value is System.Collections.ICollection))
-                .Select(f => $"{Environment.NewLine}  {f.Name} = {f.Value}"));
+            return dataType == null ? value?.ToString() ?? "(null)" : dataType.GetProperty(nameof(IDocumentData<object>.Data)).GetValue(value)?.ToString();
         }
     }
 }

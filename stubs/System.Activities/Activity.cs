@@ -172,6 +172,8 @@ namespace System.Activities
         internal override object GetObject(ActivityContext context) => Get(context);
 
         public static implicit operator InArgument<T>(Activity<T> expression) => new InArgument<T>(expression);
+
+        public static implicit operator InArgument<T>(T constValue) => new InArgument<T>(constValue);
     }
 
     public abstract class OutArgument : Argument

@@ -57,3 +57,17 @@ namespace System.Activities.Statements
         }
     }
 }
+
+namespace System.Activities.Statements
+{
+    /// <summary>Prints its text as a line of the run's output.</summary>
+    public sealed class WriteLine : Activity
+    {
+        public InArgument<string> Text { get; set; }
+
+        protected internal override void Execute(ActivityContext context)
+        {
+            Console.WriteLine(Text.Get(context));
+        }
+    }
+}

@@ -19,8 +19,14 @@ namespace UiPath.IntegrationService.Activities.Runtime.Helpers
 
         public override bool CanConvert(Type objectType) => objectType == typeof(DateTimeOffset) || objectType == typeof(DateTimeOffset?);
 
+        /// <summary>Reads a date written with the mask; a date the reader has already parsed is taken as it is.</summary>
         public override object ReadJson(JsonReader reader, Type objectType, object existingValue, JsonSerializer serializer)
         {
+            switch (reader.Value)
+            {
+                case DateTimeOffset parsed: return parsed;
+                case DateTime parsed: return new DateTimeOffset(parsed);
+            }
             var text = (string)reader.Value;
             if (string.IsNullOrEmpty(text))
             {

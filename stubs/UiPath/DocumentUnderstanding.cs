@@ -19,6 +19,11 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction
 
     public class ExtendedExtractionResultsForDocumentData
     {
+        /// <summary>The fields that hold a value, one "Name = value" line each.</summary>
+        public override string ToString() => string.Concat(Activities.DocumentText.FieldProperties(GetType())
+            .Select(p => (p.Name, Value: p.GetValue(this)))
+            .Where(f => f.Value != null)
+            .Select(f => $"{Environment.NewLine}  {f.Name} = {f.Value}"));
     }
 
     public class ExtractedField<T>

@@ -35,6 +35,7 @@ namespace Jobs.Tests
         }
 
         [Theory]
+        [InlineData("Main_AP_InvoiceProcessing.xaml", typeof(_brirotix_AP_InvoiceProcessing.Main_AP_InvoiceProcessing))]
         [InlineData("ProcessPayment.xaml", typeof(_brirotix_AP_InvoiceProcessing.ProcessPayment))]
         [InlineData("ValidateInvoice.xaml", typeof(_brirotix_AP_InvoiceProcessing.ValidateInvoice))]
         [InlineData("ExtractInvoiceData.xaml", typeof(_brirotix_AP_InvoiceProcessing.ExtractInvoiceData))]

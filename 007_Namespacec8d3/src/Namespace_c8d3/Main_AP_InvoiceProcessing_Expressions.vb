@@ -19,7 +19,6 @@ Imports System.Windows.Markup
 Imports Microsoft.VisualBasic.CompilerServices
 Imports UiPath.Orchestrator.Client.Models
 Imports UiPath.Platform.ResourceHandling
-Imports System.Diagnostics
 Imports Microsoft.VisualBasic.Activities
 Imports System.Xaml
 Imports UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle
@@ -53,6 +52,553 @@ Imports UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtraction
 Namespace Namespace_c8d3
 Partial Public Class Main_AP_InvoiceProcessing_Expressions
     Implements System.Activities.XamlIntegration.ICompiledExpressionRoot
+    
+    ''' <summary>
+    ''' Set once in the constructor and never Nothing afterwards. Every cache lookup is keyed on
+    ''' this root.
+    ''' </summary>
+    Private rootActivity As System.Activities.Activity
+    
+    ''' <summary>
+    ''' Filled on the first InvokeExpression call that has an activity context, then reused.
+    ''' </summary>
+    Private dataContextActivities As Object
+    
+    Private forImplementation As Boolean = true
+    
+    Public Sub New(ByVal rootActivity As System.Activities.Activity)
+        MyBase.New
+        If (rootActivity Is Nothing) Then
+            Throw New System.ArgumentNullException("rootActivity")
+        End If
+        Me.rootActivity = rootActivity
+    End Sub
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
+    <System.ComponentModel.BrowsableAttribute(false)>  _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Public Function GetLanguage() As String Implements System.Activities.XamlIntegration.ICompiledExpressionRoot.GetLanguage
+        Return "VB"
+    End Function
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
+    <System.ComponentModel.BrowsableAttribute(false)>  _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Public Function CanExecuteExpression(ByVal type As System.Type, ByVal expressionText As String, ByVal isReference As Boolean, ByVal locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByRef expressionId As Integer) As Boolean Implements System.Activities.XamlIntegration.ICompiledExpressionRoot.CanExecuteExpression
+        ' A branch matches only on the direction, the exact Type (Is compares identity), the exact
+        ' text and a Validate of the visible locations by the context class InvokeExpression uses for
+        ' that id. Branches run in id order, so a text, type and scope shared by two ids gives the
+        ' lower id.
+        If ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Boolean)) _
+                    AndAlso ((expressionText = "New Random().Next(0, 2) = 1") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 0
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "UiPathEvent") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 1
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "UiPathEventObjectType") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 2
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "UiPathEventConnector") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 3
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.MicrosoftOffice365.Files.Models.O365DriveRemoteItem)) _
+                    AndAlso ((expressionText = "invoiceFile") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2.Validate(locations, true, 0)))) Then
+            expressionId = 4
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "UiPathEventObjectId") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 5
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.IDocumentData(Of Global.UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices))) _
+                    AndAlso ((expressionText = "extractedData") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2.Validate(locations, true, 0)))) Then
+            expressionId = 6
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.MicrosoftOffice365.Files.Models.O365DriveRemoteItem)) _
+                    AndAlso ((expressionText = "invoiceFile") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 7
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.Platform.ResourceHandling.ILocalResource)) _
+                    AndAlso ((expressionText = "updatedInvoiceFile") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2.Validate(locations, true, 0)))) Then
+            expressionId = 8
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Boolean)) _
+                    AndAlso ((expressionText = "validationPath") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 9
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Boolean)) _
+                    AndAlso ((expressionText = "validationPath = False") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 10
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "taskOutput") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext3.Validate(locations, true, 0)))) Then
+            expressionId = 11
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "taskOutput.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext3_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 12
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "taskOutput.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext3_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 13
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "taskOutput") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext3_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 14
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.MicrosoftOffice365.Models.Office365Message)) _
+                    AndAlso ((expressionText = "emailFromVendor") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2.Validate(locations, true, 0)))) Then
+            expressionId = 15
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.MicrosoftOffice365.Models.Office365Message)) _
+                    AndAlso ((expressionText = "emailFromVendor") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext4_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 16
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.MicrosoftOffice365.Mail.Models.O365AttachmentLocalItem())) _
+                    AndAlso ((expressionText = "attachments") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext4.Validate(locations, true, 0)))) Then
+            expressionId = 17
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.Platform.ResourceHandling.ILocalResource)) _
+                    AndAlso ((expressionText = "attachments.FirstOrDefault.ToLocalResource") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext4_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 18
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.Platform.ResourceHandling.ILocalResource)) _
+                    AndAlso ((expressionText = "updatedInvoiceFile") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext4.Validate(locations, true, 0)))) Then
+            expressionId = 19
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Boolean)) _
+                    AndAlso ((expressionText = "Not validationPath") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext4_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 20
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.System.Boolean)) _
+                    AndAlso ((expressionText = "validationPath") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext4.Validate(locations, true, 0)))) Then
+            expressionId = 21
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.IDocumentData(Of Global.UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices))) _
+                    AndAlso ((expressionText = "extractedData") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2.Validate(locations, true, 0)))) Then
+            expressionId = 22
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.Platform.ResourceHandling.ILocalResource)) _
+                    AndAlso ((expressionText = "updatedInvoiceFile") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 23
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "vendorInCoupa") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2.Validate(locations, true, 0)))) Then
+            expressionId = 24
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "accountName") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2.Validate(locations, true, 0)))) Then
+            expressionId = 25
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Boolean)) _
+                    AndAlso ((expressionText = "validationPath") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 26
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "taskOutput") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext5.Validate(locations, true, 0)))) Then
+            expressionId = 27
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "taskOutput.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext5_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 28
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "taskOutput.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext5_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 29
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "taskOutput") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext5_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 30
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.System.Boolean)) _
+                    AndAlso ((expressionText = "validationResult") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2.Validate(locations, true, 0)))) Then
+            expressionId = 31
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.IDocumentData(Of Global.UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices))) _
+                    AndAlso ((expressionText = "extractedData") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 32
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "vendorInCoupa") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 33
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Boolean)) _
+                    AndAlso ((expressionText = "Not validationResult") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 34
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "taskObjectOutput") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext6.Validate(locations, true, 0)))) Then
+            expressionId = 35
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "String.Format(""Vendor {0} of invoice {1} does not match Coupa vendor {2}"", extractedData.Data.VendorName, extractedData.Data.InvoiceNumber, vendorInCoupa)") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext6_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 36
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "taskObjectOutput.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext6_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 37
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "taskObjectOutput.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext6_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 38
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "taskObjectOutput") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext6_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 39
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "String.Format(""Invoice {0} from {1} sent for approval"", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName)") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 40
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "String.Format(""Invoice {0} from {1}, total {2}, goes to approval."", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName, extractedData.Data.TotalAmount)") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 41
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "If(extractedData.Data.TotalAmount Is Nothing OrElse extractedData.Data.TotalAmount.Value.GetValueOrDefault() >= 10000, ""Finance"", If(extractedData.Data.TotalAmount.Value.GetValueOrDefault() >= 1000, ""HR"", ""Simple""))") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 42
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "approvalLevel") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext7.Validate(locations, true, 0)))) Then
+            expressionId = 43
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Boolean)) _
+                    AndAlso ((expressionText = "approvalLevel <> ""Finance""") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 44
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Boolean)) _
+                    AndAlso ((expressionText = "approvalLevel = ""HR""") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 45
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "approvalTaskHR") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext8.Validate(locations, true, 0)))) Then
+            expressionId = 46
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "String.Format(""HR approval of invoice {0} from {1}, total {2}"", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName, extractedData.Data.TotalAmount)") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext8_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 47
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "approvalTaskHR.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext8_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 48
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "approvalTaskHR") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext8_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 49
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "approvalHR") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext8.Validate(locations, true, 0)))) Then
+            expressionId = 50
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "approvalTaskSimple") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext9.Validate(locations, true, 0)))) Then
+            expressionId = 51
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "String.Format(""Approval of invoice {0} from {1}, total {2}"", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName, extractedData.Data.TotalAmount)") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext9_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 52
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "approvalTaskSimple.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext9_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 53
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "approvalTaskSimple") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext9_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 54
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "approvalSimple") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext9.Validate(locations, true, 0)))) Then
+            expressionId = 55
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "approvalTaskFinance") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext10.Validate(locations, true, 0)))) Then
+            expressionId = 56
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "String.Format(""Finance approval of invoice {0} from {1}, total {2}"", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName, extractedData.Data.TotalAmount)") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext10_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 57
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "approvalTaskFinance.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext10_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 58
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "approvalTaskFinance") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext10_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 59
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "approvalFinance") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext10.Validate(locations, true, 0)))) Then
+            expressionId = 60
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = """Invoice approval ("" & approvalLevel & ""): "" & approvalHR & approvalSimple & approvalFinance") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 61
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "taskObjectOutput_2") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2.Validate(locations, true, 0)))) Then
+            expressionId = 62
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "String.Format(""Two-way match of invoice {0} from {1}, total {2}"", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName, extractedData.Data.TotalAmount)") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 63
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "taskObjectOutput_2.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 64
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "taskObjectOutput_2.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 65
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "taskObjectOutput_2") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 66
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Boolean)) _
+                    AndAlso ((expressionText = "discrepanciesIdentified OrElse Not validationResult") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 67
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "String.Format(""Discrepancies in invoice {0}"", extractedData.Data.InvoiceNumber)") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 68
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "String.Format(""Invoice {0} from {1}, total {2}, does not match the vendor data in Coupa ({3})."", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName, extractedData.Data.TotalAmount, vendorInCoupa)") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 69
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "discrepanciesOutput") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext11.Validate(locations, true, 0)))) Then
+            expressionId = 70
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = "String.Format(""Resolve discrepancies of invoice {0} from {1}"", extractedData.Data.InvoiceNumber, extractedData.Data.VendorName)") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext11_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 71
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "discrepanciesOutput.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext11_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 72
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "discrepanciesOutput") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext11_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 73
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "taskObjectOutput_4") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2.Validate(locations, true, 0)))) Then
+            expressionId = 74
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "taskObjectOutput_4.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 75
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "taskObjectOutput_4.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 76
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) _
+                    AndAlso ((expressionText = "taskObjectOutput_4") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 77
+            Return true
+        ElseIf ((isReference = true) _
+                    AndAlso ((type Is GetType(Global.UiPath.IntelligentOCR.StudioWeb.Activities.DataValidation.CreatedValidationAction(Of Global.UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices))) _
+                    AndAlso ((expressionText = "createdDocumentValidationTask") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext12.Validate(locations, true, 0)))) Then
+            expressionId = 78
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.String)) _
+                    AndAlso ((expressionText = """Review Invoice "" & invoiceFile.FullName") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext12_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 79
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.IDocumentData(Of Global.UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices))) _
+                    AndAlso ((expressionText = "extractedData") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext12_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 80
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "createdDocumentValidationTask.ActionData.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext12_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 81
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.System.Int64)) _
+                    AndAlso ((expressionText = "createdDocumentValidationTask.ActionData.Id.Value") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext12_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 82
+            Return true
+        ElseIf ((isReference = false) _
+                    AndAlso ((type Is GetType(Global.UiPath.IntelligentOCR.StudioWeb.Activities.DataValidation.CreatedValidationAction(Of Global.UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices))) _
+                    AndAlso ((expressionText = "createdDocumentValidationTask") _
+                    AndAlso Main_AP_InvoiceProcessing_Expressions_TypedDataContext12_ForReadOnly.Validate(locations, true, 0)))) Then
+            expressionId = 83
+            Return true
+        Else
+            ' -1 with False tells the caller this text is not served by this root.
+            expressionId = -1
+            Return false
+        End If
+    End Function
     
     ''' <summary>
     ''' Resolves one expression by its id. Read-only ids return the computed value. Writable ids
@@ -3062,6 +3608,199 @@ Partial Public Class Main_AP_InvoiceProcessing_Expressions
         End Function
         
         
+        Friend Function __Expr32GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.IDocumentData(Of UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices))) = Function() Me.extractedData
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr32Get() As UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.IDocumentData(Of UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices)
+            Return Me.extractedData
+        End Function
+        
+        Public Function ValueType___Expr32Get() As UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.IDocumentData(Of UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices)
+            Me.GetValueTypeValues()
+            Return Me.__Expr32Get
+        End Function
+        
+        Friend Function __Expr33GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() Me.vendorInCoupa
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr33Get() As String
+            Return Me.vendorInCoupa
+        End Function
+        
+        Public Function ValueType___Expr33Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr33Get
+        End Function
+        
+        Friend Function __Expr34GetTree() As System.Linq.Expressions.Expression
+            ' validationResult is the Boolean field copy, so the tree reads the field, not a slot.
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of Boolean)) = Function() Not Me.validationResult
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr34Get() As Boolean
+            Return Not Me.validationResult
+        End Function
+        
+        Public Function ValueType___Expr34Get() As Boolean
+            Me.GetValueTypeValues()
+            Return Me.__Expr34Get
+        End Function
+        
+        Friend Function __Expr40GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() String.Format("Invoice {0} from {1} sent for approval", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName)
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr40Get() As String
+            Return String.Format("Invoice {0} from {1} sent for approval", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName)
+        End Function
+        
+        Public Function ValueType___Expr40Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr40Get
+        End Function
+        
+        Friend Function __Expr41GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() String.Format("Invoice {0} from {1}, total {2}, goes to approval.", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName, Me.extractedData.Data.TotalAmount)
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr41Get() As String
+            Return String.Format("Invoice {0} from {1}, total {2}, goes to approval.", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName, Me.extractedData.Data.TotalAmount)
+        End Function
+        
+        Public Function ValueType___Expr41Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr41Get
+        End Function
+        
+        Friend Function __Expr63GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() String.Format("Two-way match of invoice {0} from {1}, total {2}", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName, Me.extractedData.Data.TotalAmount)
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr63Get() As String
+            Return String.Format("Two-way match of invoice {0} from {1}, total {2}", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName, Me.extractedData.Data.TotalAmount)
+        End Function
+        
+        Public Function ValueType___Expr63Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr63Get
+        End Function
+        
+        Friend Function __Expr64GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of Long)) = Function() Me.taskObjectOutput_2.Id.Value
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr64Get() As Long
+            ' Throws when the task is Nothing or has no Id yet.
+            Return Me.taskObjectOutput_2.Id.Value
+        End Function
+        
+        Public Function ValueType___Expr64Get() As Long
+            Me.GetValueTypeValues()
+            Return Me.__Expr64Get
+        End Function
+        
+        Friend Function __Expr65GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of Long)) = Function() Me.taskObjectOutput_2.Id.Value
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr65Get() As Long
+            Return Me.taskObjectOutput_2.Id.Value
+        End Function
+        
+        Public Function ValueType___Expr65Get() As Long
+            Me.GetValueTypeValues()
+            Return Me.__Expr65Get
+        End Function
+        
+        Friend Function __Expr66GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) = Function() Me.taskObjectOutput_2
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr66Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Return Me.taskObjectOutput_2
+        End Function
+        
+        Public Function ValueType___Expr66Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Me.GetValueTypeValues()
+            Return Me.__Expr66Get
+        End Function
+        
+        Friend Function __Expr67GetTree() As System.Linq.Expressions.Expression
+            ' Both operands are Boolean field copies; OrElse short-circuits as in the text.
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of Boolean)) = Function() Me.discrepanciesIdentified OrElse Not Me.validationResult
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr67Get() As Boolean
+            Return Me.discrepanciesIdentified OrElse Not Me.validationResult
+        End Function
+        
+        Public Function ValueType___Expr67Get() As Boolean
+            Me.GetValueTypeValues()
+            Return Me.__Expr67Get
+        End Function
+        
+        Friend Function __Expr68GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() String.Format("Discrepancies in invoice {0}", Me.extractedData.Data.InvoiceNumber)
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr68Get() As String
+            Return String.Format("Discrepancies in invoice {0}", Me.extractedData.Data.InvoiceNumber)
+        End Function
+        
+        Public Function ValueType___Expr68Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr68Get
+        End Function
+        
+        Friend Function __Expr69GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() String.Format("Invoice {0} from {1}, total {2}, does not match the vendor data in Coupa ({3}).", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName, Me.extractedData.Data.TotalAmount, Me.vendorInCoupa)
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr69Get() As String
+            Return String.Format("Invoice {0} from {1}, total {2}, does not match the vendor data in Coupa ({3}).", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName, Me.extractedData.Data.TotalAmount, Me.vendorInCoupa)
+        End Function
+        
+        Public Function ValueType___Expr69Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr69Get
+        End Function
+        
+        Friend Function __Expr75GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of Long)) = Function() Me.taskObjectOutput_4.Id.Value
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr75Get() As Long
+            Return Me.taskObjectOutput_4.Id.Value
+        End Function
+        
         ''' <summary>
         ''' The Boolean copies are loaded first so that an expression reading them sees current
         ''' values.
@@ -3705,6 +4444,13 @@ Partial Public Class Main_AP_InvoiceProcessing_Expressions
             Return Me.__Expr16Get()
         End Function
 
+        Friend Overloads Function __Expr18GetTree() As System.Linq.Expressions.Expression
+            ' FirstOrDefault and ToLocalResource are extension calls, so the tree holds them as
+            ' static method calls on the attachments array.
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Platform.ResourceHandling.ILocalResource)) = Function() Me.attachments.FirstOrDefault.ToLocalResource
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+
         <DebuggerHidden()>
         Public Overloads Function __Expr18Get() As UiPath.Platform.ResourceHandling.ILocalResource
             ' Only the first attachment is taken and any further ones are ignored. An empty array
@@ -3996,10 +4742,1292 @@ Partial Public Class Main_AP_InvoiceProcessing_Expressions
             End Set
         End Property
 
+        Friend Shared Shadows Function GetCompiledDataContextCacheHelper(ByVal dataContextActivities As Object, ByVal activityContext As System.Activities.ActivityContext, ByVal compiledRoot As System.Activities.Activity, ByVal forImplementation As Boolean, ByVal compiledDataContextCount As Integer) As System.Activities.XamlIntegration.CompiledDataContext()
+            Return System.Activities.XamlIntegration.CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot, forImplementation, compiledDataContextCount)
+        End Function
+        
+        Public Overridable Shadows Sub SetLocationsOffset(ByVal locationsOffsetValue As Integer)
+            ' Keeps this level's copy and hands the same value down, so every level reads its
+            ' fixed slots from one shift.
+            Me.locationsOffset = locationsOffsetValue
+            MyBase.SetLocationsOffset(Me.locationsOffset)
+        End Sub
+        
+        Friend Function __Expr35GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) = Function() Me.taskObjectOutput
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr35Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Return Me.taskObjectOutput
+        End Function
+        
+        Public Function ValueType___Expr35Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Me.GetValueTypeValues()
+            Return Me.__Expr35Get
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Sub __Expr35Set(ByVal value As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            Me.taskObjectOutput = value
+        End Sub
+        
+        Public Sub ValueType___Expr35Set(ByVal value As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            Me.GetValueTypeValues()
+            Me.__Expr35Set(value)
+            Me.SetValueTypeValues()
+        End Sub
+        
+        ''' <summary>
+        ''' True only when slot 27 of the last 28 references is validationTask, with its exact type,
+        ''' and the base layout matches at the same offset.
+        ''' </summary>
+        Public Shared Shadows Function Validate(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
+            If (validateLocationCount AndAlso (locationReferences.Count < 28)) Then
+                Return False
+            End If
+            If validateLocationCount Then
+                offset = (locationReferences.Count - 28)
+            End If
+            Main_AP_InvoiceProcessing_Expressions_TypedDataContext6.expectedLocationsCount = 28
+            If ((locationReferences((offset + 27)).Name <> "validationTask") OrElse (locationReferences((offset + 27)).Type IsNot GetType(UiPath.IntelligentOCR.StudioWeb.Activities.DataValidation.CreatedValidationAction(Of UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices)))) Then
+                Return False
+            End If
+            ' The base checks its own slots at this same offset, without recounting.
+            Return Main_AP_InvoiceProcessing_Expressions_TypedDataContext2.Validate(locationReferences, False, offset)
+        End Function
     End Class
 
+    ''' <summary>
+    ''' Read-only counterpart of TypedDataContext6: validationTask at slot 27 can be read but not
+    ''' assigned.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
+    <System.ComponentModel.BrowsableAttribute(false)>  _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Partial Private Class Main_AP_InvoiceProcessing_Expressions_TypedDataContext6_ForReadOnly
+        Inherits Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly
+        
+        Private locationsOffset As Integer
+        
+        Private Shared expectedLocationsCount As Integer
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal activityContext As System.Activities.ActivityContext, ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, activityContext, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext6_ForReadOnly.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.Location), ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext6_ForReadOnly.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference))
+            MyBase.New(locationReferences)
+        End Sub
+        
+        Protected ReadOnly Property validationTask() As UiPath.IntelligentOCR.StudioWeb.Activities.DataValidation.CreatedValidationAction(Of UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices)
+            Get
+                Return CType(Me.GetVariableValue((27 + Me.locationsOffset)),UiPath.IntelligentOCR.StudioWeb.Activities.DataValidation.CreatedValidationAction(Of UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices))
+            End Get
+        End Property
+        
+        Friend Shared Shadows Function GetCompiledDataContextCacheHelper(ByVal dataContextActivities As Object, ByVal activityContext As System.Activities.ActivityContext, ByVal compiledRoot As System.Activities.Activity, ByVal forImplementation As Boolean, ByVal compiledDataContextCount As Integer) As System.Activities.XamlIntegration.CompiledDataContext()
+            Return System.Activities.XamlIntegration.CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot, forImplementation, compiledDataContextCount)
+        End Function
+        
+        Public Overridable Shadows Sub SetLocationsOffset(ByVal locationsOffsetValue As Integer)
+            ' Keeps this level's copy and hands the same value down, so every level reads its
+            ' fixed slots from one shift.
+            Me.locationsOffset = locationsOffsetValue
+            MyBase.SetLocationsOffset(Me.locationsOffset)
+        End Sub
+        
+        Friend Function __Expr36GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() String.Format("Vendor {0} of invoice {1} does not match Coupa vendor {2}", Me.extractedData.Data.VendorName, Me.extractedData.Data.InvoiceNumber, Me.vendorInCoupa)
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr36Get() As String
+            Return String.Format("Vendor {0} of invoice {1} does not match Coupa vendor {2}", Me.extractedData.Data.VendorName, Me.extractedData.Data.InvoiceNumber, Me.vendorInCoupa)
+        End Function
+        
+        Public Function ValueType___Expr36Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr36Get
+        End Function
+        
+        Friend Function __Expr37GetTree() As System.Linq.Expressions.Expression
+            ' Throws when taskObjectOutput is Nothing or has no Id yet.
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of Long)) = Function() Me.taskObjectOutput.Id.Value
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr37Get() As Long
+            Return Me.taskObjectOutput.Id.Value
+        End Function
+        
+        Public Function ValueType___Expr37Get() As Long
+            Me.GetValueTypeValues()
+            Return Me.__Expr37Get
+        End Function
+        
+        Friend Function __Expr38GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of Long)) = Function() Me.taskObjectOutput.Id.Value
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr38Get() As Long
+            Return Me.taskObjectOutput.Id.Value
+        End Function
+        
+        Public Function ValueType___Expr38Get() As Long
+            Me.GetValueTypeValues()
+            Return Me.__Expr38Get
+        End Function
+        
+        Friend Function __Expr39GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) = Function() Me.taskObjectOutput
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr39Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Return Me.taskObjectOutput
+        End Function
+        
+        Public Function ValueType___Expr39Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Me.GetValueTypeValues()
+            Return Me.__Expr39Get
+        End Function
+        
+        ''' <summary>
+        ''' True only when slot 27 of the last 28 references is validationTask, with its exact type,
+        ''' and the base layout matches at the same offset.
+        ''' </summary>
+        Public Shared Shadows Function Validate(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
+            If (validateLocationCount AndAlso (locationReferences.Count < 28)) Then
+                Return False
+            End If
+            If validateLocationCount Then
+                offset = (locationReferences.Count - 28)
+            End If
+            Main_AP_InvoiceProcessing_Expressions_TypedDataContext6_ForReadOnly.expectedLocationsCount = 28
+            If ((locationReferences((offset + 27)).Name <> "validationTask") OrElse (locationReferences((offset + 27)).Type IsNot GetType(UiPath.IntelligentOCR.StudioWeb.Activities.DataValidation.CreatedValidationAction(Of UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices)))) Then
+                Return False
+            End If
+            ' The base checks its own slots at this same offset, without recounting.
+            Return Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locationReferences, False, offset)
+        End Function
+    End Class
+    
+    ''' <summary>
+    ''' Writable context of the approval routing scope: approvalLevel at slot 27, on top of the 27
+    ''' root slots. TypedDataContext8, 9 and 10 build on it.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
+    <System.ComponentModel.BrowsableAttribute(false)>  _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Partial Private Class Main_AP_InvoiceProcessing_Expressions_TypedDataContext7
+        Inherits Main_AP_InvoiceProcessing_Expressions_TypedDataContext2
+        
+        Private locationsOffset As Integer
+        
+        Private Shared expectedLocationsCount As Integer
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal activityContext As System.Activities.ActivityContext, ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, activityContext, false)
+            If computelocationsOffset Then
+                ' Validate on this class must have run first: it sets expectedLocationsCount,
+                ' and this scope's variables are the last expectedLocationsCount locations.
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext7.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.Location), ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext7.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference))
+            MyBase.New(locationReferences)
+        End Sub
+        
+        Protected Property approvalLevel() As String
+            Get
+                Return CType(Me.GetVariableValue((27 + Me.locationsOffset)),String)
+            End Get
+            Set
+                Me.SetVariableValue((27 + Me.locationsOffset), value)
+            End Set
+        End Property
+        
+        Friend Shared Shadows Function GetCompiledDataContextCacheHelper(ByVal dataContextActivities As Object, ByVal activityContext As System.Activities.ActivityContext, ByVal compiledRoot As System.Activities.Activity, ByVal forImplementation As Boolean, ByVal compiledDataContextCount As Integer) As System.Activities.XamlIntegration.CompiledDataContext()
+            Return System.Activities.XamlIntegration.CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot, forImplementation, compiledDataContextCount)
+        End Function
+        
+        Public Overridable Shadows Sub SetLocationsOffset(ByVal locationsOffsetValue As Integer)
+            ' Keeps this level's copy and hands the same value down, so every level reads its
+            ' fixed slots from one shift.
+            Me.locationsOffset = locationsOffsetValue
+            MyBase.SetLocationsOffset(Me.locationsOffset)
+        End Sub
+        
+        Friend Function __Expr43GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() Me.approvalLevel
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr43Get() As String
+            Return Me.approvalLevel
+        End Function
+        
+        Public Function ValueType___Expr43Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr43Get
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Sub __Expr43Set(ByVal value As String)
+            Me.approvalLevel = value
+        End Sub
+        
+        Public Sub ValueType___Expr43Set(ByVal value As String)
+            Me.GetValueTypeValues()
+            Me.__Expr43Set(value)
+            Me.SetValueTypeValues()
+        End Sub
+        
+        ''' <summary>
+        ''' True only when slot 27 of the last 28 references is approvalLevel, with its exact type,
+        ''' and the base layout matches at the same offset.
+        ''' </summary>
+        Public Shared Shadows Function Validate(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
+            If (validateLocationCount AndAlso (locationReferences.Count < 28)) Then
+                Return False
+            End If
+            If validateLocationCount Then
+                offset = (locationReferences.Count - 28)
+            End If
+            Main_AP_InvoiceProcessing_Expressions_TypedDataContext7.expectedLocationsCount = 28
+            If ((locationReferences((offset + 27)).Name <> "approvalLevel") OrElse (locationReferences((offset + 27)).Type IsNot GetType(String))) Then
+                Return False
+            End If
+            ' The base checks its own slots at this same offset, without recounting.
+            Return Main_AP_InvoiceProcessing_Expressions_TypedDataContext2.Validate(locationReferences, False, offset)
+        End Function
+    End Class
+    
+    ''' <summary>
+    ''' Read-only counterpart of TypedDataContext7.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
+    <System.ComponentModel.BrowsableAttribute(false)>  _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Partial Private Class Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly
+        Inherits Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly
+        
+        Private locationsOffset As Integer
+        
+        Private Shared expectedLocationsCount As Integer
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal activityContext As System.Activities.ActivityContext, ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, activityContext, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.Location), ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference))
+            MyBase.New(locationReferences)
+        End Sub
+        
+        Protected ReadOnly Property approvalLevel() As String
+            Get
+                Return CType(Me.GetVariableValue((27 + Me.locationsOffset)),String)
+            End Get
+        End Property
+        
+        Friend Shared Shadows Function GetCompiledDataContextCacheHelper(ByVal dataContextActivities As Object, ByVal activityContext As System.Activities.ActivityContext, ByVal compiledRoot As System.Activities.Activity, ByVal forImplementation As Boolean, ByVal compiledDataContextCount As Integer) As System.Activities.XamlIntegration.CompiledDataContext()
+            Return System.Activities.XamlIntegration.CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot, forImplementation, compiledDataContextCount)
+        End Function
+        
+        Public Overridable Shadows Sub SetLocationsOffset(ByVal locationsOffsetValue As Integer)
+            ' Keeps this level's copy and hands the same value down, so every level reads its
+            ' fixed slots from one shift.
+            Me.locationsOffset = locationsOffsetValue
+            MyBase.SetLocationsOffset(Me.locationsOffset)
+        End Sub
+        
+        Friend Function __Expr42GetTree() As System.Linq.Expressions.Expression
+            ' A missing TotalAmount field routes to Finance; an empty amount counts as 0.
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() If(Me.extractedData.Data.TotalAmount Is Nothing OrElse Me.extractedData.Data.TotalAmount.Value.GetValueOrDefault() >= 10000, "Finance", If(Me.extractedData.Data.TotalAmount.Value.GetValueOrDefault() >= 1000, "HR", "Simple"))
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr42Get() As String
+            Return If(Me.extractedData.Data.TotalAmount Is Nothing OrElse Me.extractedData.Data.TotalAmount.Value.GetValueOrDefault() >= 10000, "Finance", If(Me.extractedData.Data.TotalAmount.Value.GetValueOrDefault() >= 1000, "HR", "Simple"))
+        End Function
+        
+        Public Function ValueType___Expr42Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr42Get
+        End Function
+        
+        Friend Function __Expr44GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of Boolean)) = Function() Me.approvalLevel <> "Finance"
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr44Get() As Boolean
+            Return Me.approvalLevel <> "Finance"
+        End Function
+        
+        Public Function ValueType___Expr44Get() As Boolean
+            Me.GetValueTypeValues()
+            Return Me.__Expr44Get
+        End Function
+        
+        Friend Function __Expr45GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of Boolean)) = Function() Me.approvalLevel = "HR"
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr45Get() As Boolean
+            Return Me.approvalLevel = "HR"
+        End Function
+        
+        Public Function ValueType___Expr45Get() As Boolean
+            Me.GetValueTypeValues()
+            Return Me.__Expr45Get
+        End Function
+        
+        Friend Function __Expr61GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() "Invoice approval (" & Me.approvalLevel & "): " & Me.approvalHR & Me.approvalSimple & Me.approvalFinance
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr61Get() As String
+            Return "Invoice approval (" & Me.approvalLevel & "): " & Me.approvalHR & Me.approvalSimple & Me.approvalFinance
+        End Function
+        
+        Public Function ValueType___Expr61Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr61Get
+        End Function
+        
+        ''' <summary>
+        ''' True only when slot 27 of the last 28 references is approvalLevel, with its exact type,
+        ''' and the base layout matches at the same offset.
+        ''' </summary>
+        Public Shared Shadows Function Validate(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
+            If (validateLocationCount AndAlso (locationReferences.Count < 28)) Then
+                Return False
+            End If
+            If validateLocationCount Then
+                offset = (locationReferences.Count - 28)
+            End If
+            Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly.expectedLocationsCount = 28
+            If ((locationReferences((offset + 27)).Name <> "approvalLevel") OrElse (locationReferences((offset + 27)).Type IsNot GetType(String))) Then
+                Return False
+            End If
+            ' The base checks its own slots at this same offset, without recounting.
+            Return Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly.Validate(locationReferences, False, offset)
+        End Function
+    End Class
+    
+    ''' <summary>
+    ''' HR branch of the approval scope: approvalTaskHR at slot 28, after approvalLevel. Id 50
+    ''' writes the root variable approvalHR through the inherited property.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
+    <System.ComponentModel.BrowsableAttribute(false)>  _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Partial Private Class Main_AP_InvoiceProcessing_Expressions_TypedDataContext8
+        Inherits Main_AP_InvoiceProcessing_Expressions_TypedDataContext7
+        
+        Private locationsOffset As Integer
+        
+        Private Shared expectedLocationsCount As Integer
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal activityContext As System.Activities.ActivityContext, ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, activityContext, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext8.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.Location), ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext8.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference))
+            MyBase.New(locationReferences)
+        End Sub
+        
+        Protected Property approvalTaskHR() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Get
+                Return CType(Me.GetVariableValue((28 + Me.locationsOffset)),UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            End Get
+            Set
+                Me.SetVariableValue((28 + Me.locationsOffset), value)
+            End Set
+        End Property
+        
+        Friend Shared Shadows Function GetCompiledDataContextCacheHelper(ByVal dataContextActivities As Object, ByVal activityContext As System.Activities.ActivityContext, ByVal compiledRoot As System.Activities.Activity, ByVal forImplementation As Boolean, ByVal compiledDataContextCount As Integer) As System.Activities.XamlIntegration.CompiledDataContext()
+            Return System.Activities.XamlIntegration.CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot, forImplementation, compiledDataContextCount)
+        End Function
+        
+        Public Overridable Shadows Sub SetLocationsOffset(ByVal locationsOffsetValue As Integer)
+            ' Keeps this level's copy and hands the same value down, so every level reads its
+            ' fixed slots from one shift.
+            Me.locationsOffset = locationsOffsetValue
+            MyBase.SetLocationsOffset(Me.locationsOffset)
+        End Sub
+        
+        Friend Function __Expr46GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) = Function() Me.approvalTaskHR
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr46Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Return Me.approvalTaskHR
+        End Function
+        
+        Public Function ValueType___Expr46Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Me.GetValueTypeValues()
+            Return Me.__Expr46Get
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Sub __Expr46Set(ByVal value As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            Me.approvalTaskHR = value
+        End Sub
+        
+        Public Sub ValueType___Expr46Set(ByVal value As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            Me.GetValueTypeValues()
+            Me.__Expr46Set(value)
+            Me.SetValueTypeValues()
+        End Sub
+        
+        Friend Function __Expr50GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() Me.approvalHR
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr50Get() As String
+            Return Me.approvalHR
+        End Function
+        
+        Public Function ValueType___Expr50Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr50Get
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Sub __Expr50Set(ByVal value As String)
+            Me.approvalHR = value
+        End Sub
+        
+        Public Sub ValueType___Expr50Set(ByVal value As String)
+            Me.GetValueTypeValues()
+            Me.__Expr50Set(value)
+            Me.SetValueTypeValues()
+        End Sub
+        
+        ''' <summary>
+        ''' True only when slot 28 of the last 29 references is approvalTaskHR, with its exact type,
+        ''' and the base layout matches at the same offset.
+        ''' </summary>
+        Public Shared Shadows Function Validate(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
+            If (validateLocationCount AndAlso (locationReferences.Count < 29)) Then
+                Return False
+            End If
+            If validateLocationCount Then
+                offset = (locationReferences.Count - 29)
+            End If
+            Main_AP_InvoiceProcessing_Expressions_TypedDataContext8.expectedLocationsCount = 29
+            If ((locationReferences((offset + 28)).Name <> "approvalTaskHR") OrElse (locationReferences((offset + 28)).Type IsNot GetType(UiPath.Persistence.Activities.ExternalTask.ExternalTaskData))) Then
+                Return False
+            End If
+            ' The base checks its own slots at this same offset, without recounting.
+            Return Main_AP_InvoiceProcessing_Expressions_TypedDataContext7.Validate(locationReferences, False, offset)
+        End Function
+    End Class
+    
+    ''' <summary>
+    ''' Read-only counterpart of TypedDataContext8.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
+    <System.ComponentModel.BrowsableAttribute(false)>  _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Partial Private Class Main_AP_InvoiceProcessing_Expressions_TypedDataContext8_ForReadOnly
+        Inherits Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly
+        
+        Private locationsOffset As Integer
+        
+        Private Shared expectedLocationsCount As Integer
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal activityContext As System.Activities.ActivityContext, ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, activityContext, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext8_ForReadOnly.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.Location), ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext8_ForReadOnly.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference))
+            MyBase.New(locationReferences)
+        End Sub
+        
+        Protected ReadOnly Property approvalTaskHR() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Get
+                Return CType(Me.GetVariableValue((28 + Me.locationsOffset)),UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            End Get
+        End Property
+        
+        Friend Shared Shadows Function GetCompiledDataContextCacheHelper(ByVal dataContextActivities As Object, ByVal activityContext As System.Activities.ActivityContext, ByVal compiledRoot As System.Activities.Activity, ByVal forImplementation As Boolean, ByVal compiledDataContextCount As Integer) As System.Activities.XamlIntegration.CompiledDataContext()
+            Return System.Activities.XamlIntegration.CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot, forImplementation, compiledDataContextCount)
+        End Function
+        
+        Public Overridable Shadows Sub SetLocationsOffset(ByVal locationsOffsetValue As Integer)
+            ' Keeps this level's copy and hands the same value down, so every level reads its
+            ' fixed slots from one shift.
+            Me.locationsOffset = locationsOffsetValue
+            MyBase.SetLocationsOffset(Me.locationsOffset)
+        End Sub
+        
+        Friend Function __Expr47GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() String.Format("HR approval of invoice {0} from {1}, total {2}", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName, Me.extractedData.Data.TotalAmount)
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr47Get() As String
+            Return String.Format("HR approval of invoice {0} from {1}, total {2}", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName, Me.extractedData.Data.TotalAmount)
+        End Function
+        
+        Public Function ValueType___Expr47Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr47Get
+        End Function
+        
+        Friend Function __Expr48GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of Long)) = Function() Me.approvalTaskHR.Id.Value
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr48Get() As Long
+            Return Me.approvalTaskHR.Id.Value
+        End Function
+        
+        Public Function ValueType___Expr48Get() As Long
+            Me.GetValueTypeValues()
+            Return Me.__Expr48Get
+        End Function
+        
+        Friend Function __Expr49GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) = Function() Me.approvalTaskHR
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr49Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Return Me.approvalTaskHR
+        End Function
+        
+        Public Function ValueType___Expr49Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Me.GetValueTypeValues()
+            Return Me.__Expr49Get
+        End Function
+        
+        ''' <summary>
+        ''' True only when slot 28 of the last 29 references is approvalTaskHR, with its exact type,
+        ''' and the base layout matches at the same offset.
+        ''' </summary>
+        Public Shared Shadows Function Validate(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
+            If (validateLocationCount AndAlso (locationReferences.Count < 29)) Then
+                Return False
+            End If
+            If validateLocationCount Then
+                offset = (locationReferences.Count - 29)
+            End If
+            Main_AP_InvoiceProcessing_Expressions_TypedDataContext8_ForReadOnly.expectedLocationsCount = 29
+            If ((locationReferences((offset + 28)).Name <> "approvalTaskHR") OrElse (locationReferences((offset + 28)).Type IsNot GetType(UiPath.Persistence.Activities.ExternalTask.ExternalTaskData))) Then
+                Return False
+            End If
+            ' The base checks its own slots at this same offset, without recounting.
+            Return Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly.Validate(locationReferences, False, offset)
+        End Function
+    End Class
+    
+    ''' <summary>
+    ''' Simple branch of the approval scope: approvalTaskSimple at slot 28. Id 55 writes the root
+    ''' variable approvalSimple.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
+    <System.ComponentModel.BrowsableAttribute(false)>  _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Partial Private Class Main_AP_InvoiceProcessing_Expressions_TypedDataContext9
+        Inherits Main_AP_InvoiceProcessing_Expressions_TypedDataContext7
+        
+        Private locationsOffset As Integer
+        
+        Private Shared expectedLocationsCount As Integer
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal activityContext As System.Activities.ActivityContext, ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, activityContext, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext9.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.Location), ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext9.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference))
+            MyBase.New(locationReferences)
+        End Sub
+        
+        Protected Property approvalTaskSimple() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Get
+                Return CType(Me.GetVariableValue((28 + Me.locationsOffset)),UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            End Get
+            Set
+                Me.SetVariableValue((28 + Me.locationsOffset), value)
+            End Set
+        End Property
+        
+        Friend Shared Shadows Function GetCompiledDataContextCacheHelper(ByVal dataContextActivities As Object, ByVal activityContext As System.Activities.ActivityContext, ByVal compiledRoot As System.Activities.Activity, ByVal forImplementation As Boolean, ByVal compiledDataContextCount As Integer) As System.Activities.XamlIntegration.CompiledDataContext()
+            Return System.Activities.XamlIntegration.CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot, forImplementation, compiledDataContextCount)
+        End Function
+        
+        Public Overridable Shadows Sub SetLocationsOffset(ByVal locationsOffsetValue As Integer)
+            ' Keeps this level's copy and hands the same value down, so every level reads its
+            ' fixed slots from one shift.
+            Me.locationsOffset = locationsOffsetValue
+            MyBase.SetLocationsOffset(Me.locationsOffset)
+        End Sub
+        
+        Friend Function __Expr51GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) = Function() Me.approvalTaskSimple
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr51Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Return Me.approvalTaskSimple
+        End Function
+        
+        Public Function ValueType___Expr51Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Me.GetValueTypeValues()
+            Return Me.__Expr51Get
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Sub __Expr51Set(ByVal value As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            Me.approvalTaskSimple = value
+        End Sub
+        
+        Public Sub ValueType___Expr51Set(ByVal value As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            Me.GetValueTypeValues()
+            Me.__Expr51Set(value)
+            Me.SetValueTypeValues()
+        End Sub
+        
+        Friend Function __Expr55GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() Me.approvalSimple
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr55Get() As String
+            Return Me.approvalSimple
+        End Function
+        
+        Public Function ValueType___Expr55Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr55Get
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Sub __Expr55Set(ByVal value As String)
+            Me.approvalSimple = value
+        End Sub
+        
+        Public Sub ValueType___Expr55Set(ByVal value As String)
+            Me.GetValueTypeValues()
+            Me.__Expr55Set(value)
+            Me.SetValueTypeValues()
+        End Sub
+        
+        ''' <summary>
+        ''' True only when slot 28 of the last 29 references is approvalTaskSimple, with its exact type,
+        ''' and the base layout matches at the same offset.
+        ''' </summary>
+        Public Shared Shadows Function Validate(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
+            If (validateLocationCount AndAlso (locationReferences.Count < 29)) Then
+                Return False
+            End If
+            If validateLocationCount Then
+                offset = (locationReferences.Count - 29)
+            End If
+            Main_AP_InvoiceProcessing_Expressions_TypedDataContext9.expectedLocationsCount = 29
+            If ((locationReferences((offset + 28)).Name <> "approvalTaskSimple") OrElse (locationReferences((offset + 28)).Type IsNot GetType(UiPath.Persistence.Activities.ExternalTask.ExternalTaskData))) Then
+                Return False
+            End If
+            ' The base checks its own slots at this same offset, without recounting.
+            Return Main_AP_InvoiceProcessing_Expressions_TypedDataContext7.Validate(locationReferences, False, offset)
+        End Function
+    End Class
+    
+    ''' <summary>
+    ''' Read-only counterpart of TypedDataContext9.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
+    <System.ComponentModel.BrowsableAttribute(false)>  _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Partial Private Class Main_AP_InvoiceProcessing_Expressions_TypedDataContext9_ForReadOnly
+        Inherits Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly
+        
+        Private locationsOffset As Integer
+        
+        Private Shared expectedLocationsCount As Integer
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal activityContext As System.Activities.ActivityContext, ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, activityContext, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext9_ForReadOnly.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.Location), ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext9_ForReadOnly.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference))
+            MyBase.New(locationReferences)
+        End Sub
+        
+        Protected ReadOnly Property approvalTaskSimple() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Get
+                Return CType(Me.GetVariableValue((28 + Me.locationsOffset)),UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            End Get
+        End Property
+        
+        Friend Shared Shadows Function GetCompiledDataContextCacheHelper(ByVal dataContextActivities As Object, ByVal activityContext As System.Activities.ActivityContext, ByVal compiledRoot As System.Activities.Activity, ByVal forImplementation As Boolean, ByVal compiledDataContextCount As Integer) As System.Activities.XamlIntegration.CompiledDataContext()
+            Return System.Activities.XamlIntegration.CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot, forImplementation, compiledDataContextCount)
+        End Function
+        
+        Public Overridable Shadows Sub SetLocationsOffset(ByVal locationsOffsetValue As Integer)
+            ' Keeps this level's copy and hands the same value down, so every level reads its
+            ' fixed slots from one shift.
+            Me.locationsOffset = locationsOffsetValue
+            MyBase.SetLocationsOffset(Me.locationsOffset)
+        End Sub
+        
+        Friend Function __Expr52GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() String.Format("Approval of invoice {0} from {1}, total {2}", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName, Me.extractedData.Data.TotalAmount)
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr52Get() As String
+            Return String.Format("Approval of invoice {0} from {1}, total {2}", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName, Me.extractedData.Data.TotalAmount)
+        End Function
+        
+        Public Function ValueType___Expr52Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr52Get
+        End Function
+        
+        Friend Function __Expr53GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of Long)) = Function() Me.approvalTaskSimple.Id.Value
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr53Get() As Long
+            Return Me.approvalTaskSimple.Id.Value
+        End Function
+        
+        Public Function ValueType___Expr53Get() As Long
+            Me.GetValueTypeValues()
+            Return Me.__Expr53Get
+        End Function
+        
+        Friend Function __Expr54GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) = Function() Me.approvalTaskSimple
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr54Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Return Me.approvalTaskSimple
+        End Function
+        
+        Public Function ValueType___Expr54Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Me.GetValueTypeValues()
+            Return Me.__Expr54Get
+        End Function
+        
+        ''' <summary>
+        ''' True only when slot 28 of the last 29 references is approvalTaskSimple, with its exact type,
+        ''' and the base layout matches at the same offset.
+        ''' </summary>
+        Public Shared Shadows Function Validate(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
+            If (validateLocationCount AndAlso (locationReferences.Count < 29)) Then
+                Return False
+            End If
+            If validateLocationCount Then
+                offset = (locationReferences.Count - 29)
+            End If
+            Main_AP_InvoiceProcessing_Expressions_TypedDataContext9_ForReadOnly.expectedLocationsCount = 29
+            If ((locationReferences((offset + 28)).Name <> "approvalTaskSimple") OrElse (locationReferences((offset + 28)).Type IsNot GetType(UiPath.Persistence.Activities.ExternalTask.ExternalTaskData))) Then
+                Return False
+            End If
+            ' The base checks its own slots at this same offset, without recounting.
+            Return Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly.Validate(locationReferences, False, offset)
+        End Function
+    End Class
+    
+    ''' <summary>
+    ''' Finance branch of the approval scope: approvalTaskFinance at slot 28. Id 60 writes the root
+    ''' variable approvalFinance.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
+    <System.ComponentModel.BrowsableAttribute(false)>  _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Partial Private Class Main_AP_InvoiceProcessing_Expressions_TypedDataContext10
+        Inherits Main_AP_InvoiceProcessing_Expressions_TypedDataContext7
+        
+        Private locationsOffset As Integer
+        
+        Private Shared expectedLocationsCount As Integer
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal activityContext As System.Activities.ActivityContext, ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, activityContext, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext10.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.Location), ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext10.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference))
+            MyBase.New(locationReferences)
+        End Sub
+        
+        Protected Property approvalTaskFinance() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Get
+                Return CType(Me.GetVariableValue((28 + Me.locationsOffset)),UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            End Get
+            Set
+                Me.SetVariableValue((28 + Me.locationsOffset), value)
+            End Set
+        End Property
+        
+        Friend Shared Shadows Function GetCompiledDataContextCacheHelper(ByVal dataContextActivities As Object, ByVal activityContext As System.Activities.ActivityContext, ByVal compiledRoot As System.Activities.Activity, ByVal forImplementation As Boolean, ByVal compiledDataContextCount As Integer) As System.Activities.XamlIntegration.CompiledDataContext()
+            Return System.Activities.XamlIntegration.CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot, forImplementation, compiledDataContextCount)
+        End Function
+        
+        Public Overridable Shadows Sub SetLocationsOffset(ByVal locationsOffsetValue As Integer)
+            ' Keeps this level's copy and hands the same value down, so every level reads its
+            ' fixed slots from one shift.
+            Me.locationsOffset = locationsOffsetValue
+            MyBase.SetLocationsOffset(Me.locationsOffset)
+        End Sub
+        
+        Friend Function __Expr56GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) = Function() Me.approvalTaskFinance
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr56Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Return Me.approvalTaskFinance
+        End Function
+        
+        Public Function ValueType___Expr56Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Me.GetValueTypeValues()
+            Return Me.__Expr56Get
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Sub __Expr56Set(ByVal value As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            Me.approvalTaskFinance = value
+        End Sub
+        
+        Public Sub ValueType___Expr56Set(ByVal value As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            Me.GetValueTypeValues()
+            Me.__Expr56Set(value)
+            Me.SetValueTypeValues()
+        End Sub
+        
+        Friend Function __Expr60GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() Me.approvalFinance
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr60Get() As String
+            Return Me.approvalFinance
+        End Function
+        
+        Public Function ValueType___Expr60Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr60Get
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Sub __Expr60Set(ByVal value As String)
+            Me.approvalFinance = value
+        End Sub
+        
+        Public Sub ValueType___Expr60Set(ByVal value As String)
+            Me.GetValueTypeValues()
+            Me.__Expr60Set(value)
+            Me.SetValueTypeValues()
+        End Sub
+        
+        ''' <summary>
+        ''' True only when slot 28 of the last 29 references is approvalTaskFinance, with its exact type,
+        ''' and the base layout matches at the same offset.
+        ''' </summary>
+        Public Shared Shadows Function Validate(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
+            If (validateLocationCount AndAlso (locationReferences.Count < 29)) Then
+                Return False
+            End If
+            If validateLocationCount Then
+                offset = (locationReferences.Count - 29)
+            End If
+            Main_AP_InvoiceProcessing_Expressions_TypedDataContext10.expectedLocationsCount = 29
+            If ((locationReferences((offset + 28)).Name <> "approvalTaskFinance") OrElse (locationReferences((offset + 28)).Type IsNot GetType(UiPath.Persistence.Activities.ExternalTask.ExternalTaskData))) Then
+                Return False
+            End If
+            ' The base checks its own slots at this same offset, without recounting.
+            Return Main_AP_InvoiceProcessing_Expressions_TypedDataContext7.Validate(locationReferences, False, offset)
+        End Function
+    End Class
+    
+    ''' <summary>
+    ''' Read-only counterpart of TypedDataContext10.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
+    <System.ComponentModel.BrowsableAttribute(false)>  _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Partial Private Class Main_AP_InvoiceProcessing_Expressions_TypedDataContext10_ForReadOnly
+        Inherits Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly
+        
+        Private locationsOffset As Integer
+        
+        Private Shared expectedLocationsCount As Integer
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal activityContext As System.Activities.ActivityContext, ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, activityContext, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext10_ForReadOnly.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.Location), ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext10_ForReadOnly.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference))
+            MyBase.New(locationReferences)
+        End Sub
+        
+        Protected ReadOnly Property approvalTaskFinance() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Get
+                Return CType(Me.GetVariableValue((28 + Me.locationsOffset)),UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            End Get
+        End Property
+        
+        Friend Shared Shadows Function GetCompiledDataContextCacheHelper(ByVal dataContextActivities As Object, ByVal activityContext As System.Activities.ActivityContext, ByVal compiledRoot As System.Activities.Activity, ByVal forImplementation As Boolean, ByVal compiledDataContextCount As Integer) As System.Activities.XamlIntegration.CompiledDataContext()
+            Return System.Activities.XamlIntegration.CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot, forImplementation, compiledDataContextCount)
+        End Function
+        
+        Public Overridable Shadows Sub SetLocationsOffset(ByVal locationsOffsetValue As Integer)
+            ' Keeps this level's copy and hands the same value down, so every level reads its
+            ' fixed slots from one shift.
+            Me.locationsOffset = locationsOffsetValue
+            MyBase.SetLocationsOffset(Me.locationsOffset)
+        End Sub
+        
+        Friend Function __Expr57GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() String.Format("Finance approval of invoice {0} from {1}, total {2}", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName, Me.extractedData.Data.TotalAmount)
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr57Get() As String
+            Return String.Format("Finance approval of invoice {0} from {1}, total {2}", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName, Me.extractedData.Data.TotalAmount)
+        End Function
+        
+        Public Function ValueType___Expr57Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr57Get
+        End Function
+        
+        Friend Function __Expr58GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of Long)) = Function() Me.approvalTaskFinance.Id.Value
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr58Get() As Long
+            Return Me.approvalTaskFinance.Id.Value
+        End Function
+        
+        Public Function ValueType___Expr58Get() As Long
+            Me.GetValueTypeValues()
+            Return Me.__Expr58Get
+        End Function
+        
+        Friend Function __Expr59GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) = Function() Me.approvalTaskFinance
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr59Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Return Me.approvalTaskFinance
+        End Function
+        
+        Public Function ValueType___Expr59Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Me.GetValueTypeValues()
+            Return Me.__Expr59Get
+        End Function
+        
+        ''' <summary>
+        ''' True only when slot 28 of the last 29 references is approvalTaskFinance, with its exact type,
+        ''' and the base layout matches at the same offset.
+        ''' </summary>
+        Public Shared Shadows Function Validate(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
+            If (validateLocationCount AndAlso (locationReferences.Count < 29)) Then
+                Return False
+            End If
+            If validateLocationCount Then
+                offset = (locationReferences.Count - 29)
+            End If
+            Main_AP_InvoiceProcessing_Expressions_TypedDataContext10_ForReadOnly.expectedLocationsCount = 29
+            If ((locationReferences((offset + 28)).Name <> "approvalTaskFinance") OrElse (locationReferences((offset + 28)).Type IsNot GetType(UiPath.Persistence.Activities.ExternalTask.ExternalTaskData))) Then
+                Return False
+            End If
+            ' The base checks its own slots at this same offset, without recounting.
+            Return Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly.Validate(locationReferences, False, offset)
+        End Function
+    End Class
+    
+    ''' <summary>
+    ''' Writable context of the discrepancy scope: discrepanciesOutput at slot 27.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
+    <System.ComponentModel.BrowsableAttribute(false)>  _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
+    Partial Private Class Main_AP_InvoiceProcessing_Expressions_TypedDataContext11
+        Inherits Main_AP_InvoiceProcessing_Expressions_TypedDataContext2
+        
+        Private locationsOffset As Integer
+        
+        Private Shared expectedLocationsCount As Integer
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal activityContext As System.Activities.ActivityContext, ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, activityContext, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext11.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.Location), ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext11.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference))
+            MyBase.New(locationReferences)
+        End Sub
+        
+        Protected Property discrepanciesOutput() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Get
+                Return CType(Me.GetVariableValue((27 + Me.locationsOffset)),UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            End Get
+            Set
+                Me.SetVariableValue((27 + Me.locationsOffset), value)
+            End Set
+        End Property
+        
+        Friend Shared Shadows Function GetCompiledDataContextCacheHelper(ByVal dataContextActivities As Object, ByVal activityContext As System.Activities.ActivityContext, ByVal compiledRoot As System.Activities.Activity, ByVal forImplementation As Boolean, ByVal compiledDataContextCount As Integer) As System.Activities.XamlIntegration.CompiledDataContext()
+            Return System.Activities.XamlIntegration.CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot, forImplementation, compiledDataContextCount)
+        End Function
+        
+        Public Overridable Shadows Sub SetLocationsOffset(ByVal locationsOffsetValue As Integer)
+            ' Keeps this level's copy and hands the same value down, so every level reads its
+            ' fixed slots from one shift.
+            Me.locationsOffset = locationsOffsetValue
+            MyBase.SetLocationsOffset(Me.locationsOffset)
+        End Sub
+        
+        Friend Function __Expr70GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)) = Function() Me.discrepanciesOutput
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr70Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Return Me.discrepanciesOutput
+        End Function
+        
+        Public Function ValueType___Expr70Get() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Me.GetValueTypeValues()
+            Return Me.__Expr70Get
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Sub __Expr70Set(ByVal value As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            Me.discrepanciesOutput = value
+        End Sub
+        
+        Public Sub ValueType___Expr70Set(ByVal value As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            Me.GetValueTypeValues()
+            Me.__Expr70Set(value)
+            Me.SetValueTypeValues()
+        End Sub
+        
+        ''' <summary>
+        ''' True only when slot 27 of the last 28 references is discrepanciesOutput, with its exact type,
+        ''' and the base layout matches at the same offset.
+        ''' </summary>
+        Public Shared Shadows Function Validate(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer) As Boolean
+            If (validateLocationCount AndAlso (locationReferences.Count < 28)) Then
+                Return False
+            End If
+            If validateLocationCount Then
+                offset = (locationReferences.Count - 28)
+            End If
+            Main_AP_InvoiceProcessing_Expressions_TypedDataContext11.expectedLocationsCount = 28
+            If ((locationReferences((offset + 27)).Name <> "discrepanciesOutput") OrElse (locationReferences((offset + 27)).Type IsNot GetType(UiPath.Persistence.Activities.ExternalTask.ExternalTaskData))) Then
+                Return False
+            End If
+            ' The base checks its own slots at this same offset, without recounting.
+            Return Main_AP_InvoiceProcessing_Expressions_TypedDataContext2.Validate(locationReferences, False, offset)
+        End Function
+    End Class
+    
+    ''' <summary>
+    ''' Read-only context of the discrepancy scope: discrepanciesOutput at slot 27 can be read but
+    ''' not assigned.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
+    <System.ComponentModel.BrowsableAttribute(false)>  _
+    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
     Partial Private Class Main_AP_InvoiceProcessing_Expressions_TypedDataContext11_ForReadOnly
         Inherits Namespace_c8d3.Main_AP_InvoiceProcessing_Expressions.Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly
+        
+        Private locationsOffset As Integer
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal activityContext As System.Activities.ActivityContext, ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, activityContext, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext11_ForReadOnly.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.Location), ByVal computelocationsOffset As Boolean)
+            MyBase.New(locations, false)
+            If computelocationsOffset Then
+                Me.SetLocationsOffset((locations.Count - Main_AP_InvoiceProcessing_Expressions_TypedDataContext11_ForReadOnly.expectedLocationsCount))
+            End If
+        End Sub
+        
+        Public Sub New(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference))
+            MyBase.New(locationReferences)
+        End Sub
+        
+        Protected ReadOnly Property discrepanciesOutput() As UiPath.Persistence.Activities.ExternalTask.ExternalTaskData
+            Get
+                Return CType(Me.GetVariableValue((27 + Me.locationsOffset)),UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+            End Get
+        End Property
+        
+        Friend Shared Shadows Function GetCompiledDataContextCacheHelper(ByVal dataContextActivities As Object, ByVal activityContext As System.Activities.ActivityContext, ByVal compiledRoot As System.Activities.Activity, ByVal forImplementation As Boolean, ByVal compiledDataContextCount As Integer) As System.Activities.XamlIntegration.CompiledDataContext()
+            Return System.Activities.XamlIntegration.CompiledDataContext.GetCompiledDataContextCache(dataContextActivities, activityContext, compiledRoot, forImplementation, compiledDataContextCount)
+        End Function
+        
+        Public Overridable Shadows Sub SetLocationsOffset(ByVal locationsOffsetValue As Integer)
+            ' Keeps this level's copy and hands the same value down, so every level reads its
+            ' fixed slots from one shift.
+            Me.locationsOffset = locationsOffsetValue
+            MyBase.SetLocationsOffset(Me.locationsOffset)
+        End Sub
+        
+        Friend Function __Expr71GetTree() As System.Linq.Expressions.Expression
+            Dim tree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() String.Format("Resolve discrepancies of invoice {0} from {1}", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName)
+            Return MyBase.RewriteExpressionTree(tree)
+        End Function
+        
+        <System.Diagnostics.DebuggerHidden()>  _
+        Public Function __Expr71Get() As String
+            Return String.Format("Resolve discrepancies of invoice {0} from {1}", Me.extractedData.Data.InvoiceNumber, Me.extractedData.Data.VendorName)
+        End Function
+        
+        Public Function ValueType___Expr71Get() As String
+            Me.GetValueTypeValues()
+            Return Me.__Expr71Get
+        End Function
+        
 
         ''' <summary>
         ''' The tree form and __Expr72Get below must describe the same expression, or the tree and
