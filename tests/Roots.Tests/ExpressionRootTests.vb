@@ -52,4 +52,29 @@ Public Class ExpressionRootTests
         Assert.False(root.CanExecuteExpression(GetType(IResource), "in_invoiceFile.ToLocalResource", False, args, id))
         Assert.False(root.CanExecuteExpression(GetType(ILocalResource), "in_invoiceFile.ToLocalResource", False, args.AsEnumerable().Reverse().ToList(), id))
     End Sub
+
+    <Fact>
+    Public Sub MainRootServesEachExpressionOnlyInTheScopeThatDeclaresItsVariables()
+        Dim task = GetType(UiPath.Persistence.Activities.ExternalTask.ExternalTaskData)
+        Dim message = GetType(UiPath.MicrosoftOffice365.Models.Office365Message)
+        Dim args = Refs("UiPathEvent", GetType(String), "UiPathEventObjectType", GetType(String), "UiPathEventConnector", GetType(String), "UiPathAdditionalEventData", GetType(String), "UiPathEventObjectId", GetType(String))
+        Dim main = args.Concat(Refs("transactionItem", GetType(UiPath.Core.QueueItem), "extractedData", GetType(IDocumentData(Of Invoices)), "accountName", GetType(String), "vendorInCoupa", GetType(String),
+            "validationResult", GetType(Boolean), "discrepanciesIdentified", GetType(Boolean), "invoiceFile", GetType(UiPath.MicrosoftOffice365.Files.Models.O365DriveRemoteItem), "updatedInvoiceFile", GetType(ILocalResource),
+            "taskObjectOutput", task, "taskObjectOutput_1", task, "taskObjectOutput_4", task, "taskObjectOutput_5", task, "approvalHR", GetType(String), "approvalSimple", GetType(String), "approvalFinance", GetType(String),
+            "email", message, "email_1", message, "emailFromVendor", message, "taskObjectOutput_3", task, "taskObjectOutput_2", task, "taskObjectOutput_6", task, "validationPath", GetType(Boolean))).ToList()
+        Dim routing = main.Concat(Refs("approvalLevel", GetType(String))).ToList()
+        Dim hr = routing.Concat(Refs("approvalTaskHR", task)).ToList()
+        Dim root As New Namespace_c8d3.Main_AP_InvoiceProcessing_Expressions(New Sequence())
+        Dim id As Integer
+        Assert.True(root.CanExecuteExpression(GetType(Boolean), "validationPath = False", False, main, id))
+        Assert.Equal(10, id)
+        Assert.True(root.CanExecuteExpression(GetType(String), "approvalHR", True, hr, id))
+        Assert.Equal(50, id)
+        Assert.True(root.CanExecuteExpression(GetType(Boolean), "approvalLevel = ""HR""", False, routing, id))
+        Assert.Equal(45, id)
+        Assert.False(root.CanExecuteExpression(GetType(String), "approvalHR", True, routing, id))
+        Assert.False(root.CanExecuteExpression(GetType(Boolean), "validationPath = False", False, routing, id))
+        Dim declared = Refs("UiPathEventConnector", GetType(String), "UiPathEvent", GetType(String)).Concat(main.Skip(2)).ToList()
+        Assert.False(root.CanExecuteExpression(GetType(Boolean), "validationPath = False", False, declared, id))
+    End Sub
 End Class
