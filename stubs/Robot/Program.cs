@@ -34,22 +34,22 @@ namespace Robot
                 Console.Error.WriteLine($"error: no workflow is known at '{args[0]}'");
                 return 2;
             }
-            var arguments = WorkflowInvoker.GetArguments(workflow);
-            var inputs = new Dictionary<string, object>();
-            foreach (var pair in args.Skip(1).SelectMany(a => a.StartsWith(TriggerOption) ? TriggerInputs(a.Substring(TriggerOption.Length)) : new[] { a }))
-            {
-                int eq = pair.IndexOf('=');
-                var name = eq < 0 ? pair : pair.Substring(0, eq);
-                var argument = arguments.FirstOrDefault(a => a.Name == name);
-                if (eq < 0 || argument == null)
-                {
-                    Console.Error.WriteLine($"error: '{args[0]}' has no input named '{name}'");
-                    return 2;
-                }
-                inputs[name] = Convert(pair.Substring(eq + 1), WorkflowInvoker.ArgumentType(argument));
-            }
             try
             {
+                var arguments = WorkflowInvoker.GetArguments(workflow);
+                var inputs = new Dictionary<string, object>();
+                foreach (var pair in args.Skip(1).SelectMany(a => a.StartsWith(TriggerOption) ? TriggerInputs(a.Substring(TriggerOption.Length)) : new[] { a }))
+                {
+                    int eq = pair.IndexOf('=');
+                    var name = eq < 0 ? pair : pair.Substring(0, eq);
+                    var argument = arguments.FirstOrDefault(a => a.Name == name);
+                    if (eq < 0 || argument == null)
+                    {
+                        Console.Error.WriteLine($"error: '{args[0]}' has no input named '{name}'");
+                        return 2;
+                    }
+                    inputs[name] = Convert(pair.Substring(eq + 1), WorkflowInvoker.ArgumentType(argument));
+                }
                 foreach (var output in WorkflowInvoker.Invoke(workflow, inputs))
                 {
                     Console.WriteLine($"{output.Key} = {Format(output.Value)}");
