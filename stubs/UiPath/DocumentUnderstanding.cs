@@ -20,7 +20,7 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction
     public class ExtendedExtractionResultsForDocumentData
     {
         /// <summary>The fields that hold a value, one "Name = value" line each.</summary>
-        public override string ToString() => string.Concat(Activities.DocumentText.FieldProperties(GetType())
+        public override string ToString() => string.Concat(DocumentFields.FieldProperties(GetType())
             .Select(p => (p.Name, Value: p.GetValue(this)))
             .Where(f => f.Value != null)
             .Select(f => $"{Environment.NewLine}  {f.Name} = {f.Value}"));
@@ -58,7 +58,7 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.DocumentClassification
 
 namespace UiPath.IntelligentOCR.StudioWeb.Activities
 {
-    internal static class DocumentText
+    internal static class DocumentFields
     {
         /// <summary>The document's "Field: value" lines, keyed by field name.</summary>
         internal static Dictionary<string, string> ReadFields(IResource file)
@@ -95,10 +95,10 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities
         /// <summary>Answers the document type whose fields the text holds most of; none when it holds none.</summary>
         protected override void Execute(ActivityContext context)
         {
-            var fields = DocumentText.ReadFields(FileInput.Get(context));
+            var fields = DocumentFields.ReadFields(FileInput.Get(context));
             var best = AppDomain.CurrentDomain.GetAssemblies().SelectMany(a => a.GetTypes())
                 .Where(t => t.IsSubclassOf(typeof(ExtendedExtractionResultsForDocumentData)))
-                .Select(t => (Type: t, Count: DocumentText.FieldProperties(t).Count(p => fields.ContainsKey(p.Name))))
+                .Select(t => (Type: t, Count: DocumentFields.FieldProperties(t).Count(p => fields.ContainsKey(p.Name))))
                 .Where(c => c.Count > 0)
                 .OrderByDescending(c => c.Count)
                 .FirstOrDefault();
@@ -130,9 +130,9 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities
         /// <summary>Fills each field of T that the text states, converted to the field's value type, through T's setters.</summary>
         protected override void Execute(ActivityContext context)
         {
-            var fields = Activities.DocumentText.ReadFields(FileInput.Get(context));
+            var fields = DocumentFields.ReadFields(FileInput.Get(context));
             var data = new T();
-            foreach (var property in Activities.DocumentText.FieldProperties(typeof(T)))
+            foreach (var property in DocumentFields.FieldProperties(typeof(T)))
             {
                 if (fields.TryGetValue(property.Name, out var text))
                 {
