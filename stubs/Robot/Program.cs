@@ -28,14 +28,14 @@ namespace Robot
                 return 2;
             }
             InvokeWorkflowFile.WorkflowFileResolver = FileMap.MapFilePathToActivity;
-            var workflow = FileMap.MapFilePathToActivity(args[0]);
-            if (workflow == null)
-            {
-                Console.Error.WriteLine($"error: no workflow is known at '{args[0]}'");
-                return 2;
-            }
             try
             {
+                var workflow = FileMap.MapFilePathToActivity(args[0]);
+                if (workflow == null)
+                {
+                    Console.Error.WriteLine($"error: no workflow is known at '{args[0]}'");
+                    return 2;
+                }
                 var arguments = WorkflowInvoker.GetArguments(workflow);
                 var inputs = new Dictionary<string, object>();
                 foreach (var pair in args.Skip(1).SelectMany(a => a.StartsWith(TriggerOption) ? TriggerInputs(a.Substring(TriggerOption.Length)) : new[] { a }))

@@ -60,6 +60,14 @@ namespace Jobs.Tests
             Assert.Throws<System.IO.FileNotFoundException>(() => FileMap.MapFilePathToActivity(path));
         }
 
+        [Fact]
+        public void StartReportsAListedWorkflowWhosePartIsNotHere()
+        {
+            var run = RobotRun.Start("", "GetInvoice.xaml");
+            Assert.Equal(1, run.Code);
+            Assert.Contains("brirotix_AP_InvoiceProcessing_GetInvoice", run.Err);
+        }
+
         [Theory]
         [InlineData("Unknown.xaml")]
         [InlineData("WrapUpProcessing.xaml", "nope=1")]
