@@ -187,48 +187,37 @@ namespace _brirotix_AP_InvoiceProcessing
             // twice therefore starts from the same baseline instead of failing on duplicate keys.
             this.IdRefDictionary = new System.Collections.Generic.Dictionary<object, string>(ConstructorIdRefDictionary);
 
-            string idRef1 = "Literal<TimeSpan>";
+            Sequence sequence = new Sequence();
 
-            string idRef2 = "Delay";
+            Delay delay = new Delay();
 
-            string idRef3 = "CreateInvoiceInCoupa";
-
-            Sequence sequence1 = new Sequence();
-            Collection<Activity> activities1 = sequence1.Activities;
-
-            // delay1_2 is a second reference to the same object, so setting properties through
-            // either name changes one Delay.
-            Delay delay1_1 = new Delay();
-            Delay delay1_2 = delay1_1;
-
-            InArgument<System.TimeSpan> inArgument1_1 = new InArgument<System.TimeSpan>();
-            InArgument<System.TimeSpan> inArgument1_2 = inArgument1_1;
+            InArgument<System.TimeSpan> duration = new InArgument<System.TimeSpan>();
 
             // The duration is parsed from the string "00:00:30" through the TimeSpan type
             // converter, giving 30 seconds, the same as TimeSpan.FromSeconds(30). A malformed
             // string would throw here while the workflow tree is being built, not when the delay
             // runs.
-            Literal<System.TimeSpan> literal1_1 = new Literal<System.TimeSpan>() { Value = (TimeSpan)System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.TimeSpan)).ConvertFrom("00:00:30")};
+            Literal<System.TimeSpan> literal = new Literal<System.TimeSpan>() { Value = (TimeSpan)System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.TimeSpan)).ConvertFrom("00:00:30")};
             // The literal writes no result of its own. Its value reaches the delay only through
             // the InArgument that wraps it.
-            literal1_1.Result = null;
-            literal1_1.DisplayName = idRef1;
-            inArgument1_2.Expression = literal1_1;
+            literal.Result = null;
+            literal.DisplayName = "Literal<TimeSpan>";
+            duration.Expression = literal;
             // Setting the evaluation order to -1 leaves the argument's order to the runtime, which
             // only matters once an activity has several arguments.
-            inArgument1_1.EvaluationOrder = -1;
-            delay1_2.Duration = inArgument1_1;
-            delay1_2.DisplayName = idRef2;
+            duration.EvaluationOrder = -1;
+            delay.Duration = duration;
+            delay.DisplayName = "Delay";
             // Init records "Delay_1" against this exact Delay instance and hands the same object
             // back. It must be registered before the sequence that contains it, matching the order
             // the tree is walked in.
-            activities1.Add((Delay)Init(delay1_1, "Delay_1"));
+            sequence.Activities.Add((Delay)Init(delay, "Delay_1"));
 
-            sequence1.DisplayName = idRef3;
+            sequence.DisplayName = "CreateInvoiceInCoupa";
             // The outer sequence is registered as "Sequence_1" after its child, and its display
             // name is the activity's own name. The sequence is what the runtime runs, so the whole
             // step is just the single 30-second delay and ends without using in_extractedData.
-            return (Sequence)Init(sequence1, "Sequence_1");
+            return (Sequence)Init(sequence, "Sequence_1");
 
         }
 

@@ -312,24 +312,6 @@ namespace _brirotix_AP_InvoiceProcessing
             // discarded. This matters because Init uses Dictionary.Add, which throws on a repeated
             // key.
             this.IdRefDictionary = new global::System.Collections.Generic.Dictionary<object, string>(this.ConstructorIdRefDictionary);
-            const string __id = @"00000000-0000-0000-0000-000000000000";
-            // These constants serve only as display names and expression texts for the nodes
-            // below. Only the expression-text values, those naming arguments or calls, affect
-            // behaviour.
-            const string __id_2 = @"Literal<String>";
-            const string __id_3 = @"invoices";
-            const string __id_4 = @"in_invoiceFile";
-            const string __id_5 = @"Literal<Int32>";
-            const string __id_6 = @"Literal<Boolean>";
-            const string __id_7 = @"Literal<Nullable<Int32>>";
-            const string __id_8 = @"out_extractedData";
-            const string __id_9 = @"VisualBasicReference<IDocumentData<Invoices>>";
-            const string __id_10 = @"Extract Document Data";
-            const string __id_11 = @"out_updatedInvoiceFile";
-            const string __id_12 = @"VisualBasicReference<ILocalResource>";
-            const string __id_13 = @"in_invoiceFile.ToLocalResource";
-            const string __id_14 = @"Assign";
-            const string __id_15 = @"ExtractInvoiceData";
             // The Sequence runs its two children in order. If extraction throws or times out, the
             // Assign never runs and out_updatedInvoiceFile is left unset.
             return (global::System.Activities.Activity)this.Init(new global::System.Activities.Statements.Sequence
@@ -342,48 +324,48 @@ namespace _brirotix_AP_InvoiceProcessing
                         // project that ID selects.
                         ProjectId = new global::System.Activities.InArgument<string>(new global::System.Activities.Expressions.Literal<string>
                         {
-                            Value = __id, Result = null, DisplayName = __id_2
+                            Value = @"00000000-0000-0000-0000-000000000000", Result = null, DisplayName = @"Literal<String>"
                         }),
                         DocType = new global::System.Activities.InArgument<string>(new global::System.Activities.Expressions.Literal<string>
                         {
                             // The document type is given as "invoices", and the activity's type
                             // argument is the Invoices bundle. Change both together so the
                             // requested type and the typed result agree.
-                            Value = __id_3, Result = null, DisplayName = __id_2
+                            Value = @"invoices", Result = null, DisplayName = @"Literal<String>"
                         }),
                         Prompt = null,
                         GptPromptWithVariables = new global::System.Collections.Generic.Dictionary<string, global::System.Activities.InArgument<string>>(),
-                        FileInput = new global::System.Activities.InArgument<global::UiPath.Platform.ResourceHandling.IResource>(new global::Microsoft.VisualBasic.Activities.VisualBasicValue<global::UiPath.Platform.ResourceHandling.IResource>(__id_4)),
+                        FileInput = new global::System.Activities.InArgument<global::UiPath.Platform.ResourceHandling.IResource>(new global::Microsoft.VisualBasic.Activities.VisualBasicValue<global::UiPath.Platform.ResourceHandling.IResource>(@"in_invoiceFile")),
                         TimeoutInSeconds = new global::System.Activities.InArgument<int>(new global::System.Activities.Expressions.Literal<int>
                         {
                             // The timeout is 3600 seconds, which is one hour, for the whole
                             // extraction call.
-                            Value = 3600, Result = null, DisplayName = __id_5
+                            Value = 3600, Result = null, DisplayName = @"Literal<Int32>"
                         }),
                         ApplyAutoValidation = new global::System.Activities.InArgument<bool>(new global::System.Activities.Expressions.Literal<bool>
                         {
                             // Auto-validation is off, so the results go straight to
                             // out_extractedData without a validation pass in this step.
-                            Value = false, Result = null, DisplayName = __id_6
+                            Value = false, Result = null, DisplayName = @"Literal<Boolean>"
                         }),
                         AutoValidationConfidenceThreshold = new global::System.Activities.InArgument<global::System.Nullable<int>>(new global::System.Activities.Expressions.Literal<global::System.Nullable<int>>
                         {
                             // A threshold of 0 is supplied even though auto-validation is switched
                             // off above. Any change to one of these two settings should be made
                             // with the other in mind.
-                            Value = 0, Result = null, DisplayName = __id_7
+                            Value = 0, Result = null, DisplayName = @"Literal<Nullable<Int32>>"
                         }),
                         GenerateData = new global::System.Activities.InArgument<bool>(new global::System.Activities.Expressions.Literal<bool>
                         {
                             // GenerateData is true so that ExtractionResults is filled with the
                             // typed IDocumentData that out_extractedData expects.
-                            Value = true, Result = null, DisplayName = __id_6
+                            Value = true, Result = null, DisplayName = @"Literal<Boolean>"
                         }),
                         ExtractionResults = new global::System.Activities.OutArgument<global::UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.IDocumentData<global::UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices>>(new global::Microsoft.VisualBasic.Activities.VisualBasicReference<global::UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.IDocumentData<global::UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtractionResultsForDocumentData.Invoices.Bundle.Invoices>>
                         {
                             // The expression text must match the OutArgument name exactly. A
                             // rename of out_extractedData has to be made here as well.
-                            ExpressionText = __id_8, Result = null, DisplayName = __id_9
+                            ExpressionText = @"out_extractedData", Result = null, DisplayName = @"VisualBasicReference<IDocumentData<Invoices>>"
                         }),
                         PersistenceId = null,
                         ExtractorDocumentType = null,
@@ -393,7 +375,7 @@ namespace _brirotix_AP_InvoiceProcessing
                         DocumentPath = null,
                         PredictionId = null,
                         ExtractorResult = null,
-                        DisplayName = __id_10
+                        DisplayName = @"Extract Document Data"
                     }, "ExtractDocumentDataWithDocumentData`1_3"),
                     (global::System.Activities.Activity)this.Init(new global::System.Activities.Statements.Assign
                     {
@@ -401,13 +383,13 @@ namespace _brirotix_AP_InvoiceProcessing
                         {
                             // The target is written as the name of the output argument and must
                             // stay in step with the property out_updatedInvoiceFile.
-                            ExpressionText = __id_11, Result = null, DisplayName = __id_12
+                            ExpressionText = @"out_updatedInvoiceFile", Result = null, DisplayName = @"VisualBasicReference<ILocalResource>"
                         }),
-                        Value = new global::System.Activities.InArgument<global::UiPath.Platform.ResourceHandling.ILocalResource>(new global::Microsoft.VisualBasic.Activities.VisualBasicValue<global::UiPath.Platform.ResourceHandling.ILocalResource>(__id_13)),
-                        DisplayName = __id_14
+                        Value = new global::System.Activities.InArgument<global::UiPath.Platform.ResourceHandling.ILocalResource>(new global::Microsoft.VisualBasic.Activities.VisualBasicValue<global::UiPath.Platform.ResourceHandling.ILocalResource>(@"in_invoiceFile.ToLocalResource")),
+                        DisplayName = @"Assign"
                     }, "Assign_1")
                 },
-                DisplayName = __id_15
+                DisplayName = @"ExtractInvoiceData"
             }, "Sequence_1");
         }
 

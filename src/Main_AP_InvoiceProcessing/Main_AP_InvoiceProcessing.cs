@@ -86,34 +86,19 @@ namespace _brirotix_AP_InvoiceProcessing
             // event leaves a value out, the argument reads as null rather than throwing. An
             // EvaluationOrder of -1 leaves the evaluation order unset, so the runtime decides when
             // this argument is evaluated.
-            System.Activities.InArgument<string> __UiPathEventConnectorDefaultValue = new System.Activities.InArgument<string>();
-            __UiPathEventConnectorDefaultValue.Expression = null;
-            __UiPathEventConnectorDefaultValue.EvaluationOrder = -1;
-            UiPathEventConnector = __UiPathEventConnectorDefaultValue;
+            UiPathEventConnector = new System.Activities.InArgument<string>() { Expression = null, EvaluationOrder = -1 };
             // The event name gets the same empty default; anything reading it inside the body must
             // cope with null when the trigger sends no event name.
-            System.Activities.InArgument<string> __UiPathEventDefaultValue = new System.Activities.InArgument<string>();
-            __UiPathEventDefaultValue.Expression = null;
-            __UiPathEventDefaultValue.EvaluationOrder = -1;
-            UiPathEvent = __UiPathEventDefaultValue;
+            UiPathEvent = new System.Activities.InArgument<string>() { Expression = null, EvaluationOrder = -1 };
             // The object type defaults to an empty argument, so a null object type has to be
             // handled wherever the body branches on it.
-            System.Activities.InArgument<string> __UiPathEventObjectTypeDefaultValue = new System.Activities.InArgument<string>();
-            __UiPathEventObjectTypeDefaultValue.Expression = null;
-            __UiPathEventObjectTypeDefaultValue.EvaluationOrder = -1;
-            UiPathEventObjectType = __UiPathEventObjectTypeDefaultValue;
+            UiPathEventObjectType = new System.Activities.InArgument<string>() { Expression = null, EvaluationOrder = -1 };
             // The object ID defaults to an empty argument as well; a lookup keyed on it receives
             // null if the webhook carried no identifier.
-            System.Activities.InArgument<string> __UiPathEventObjectIdDefaultValue = new System.Activities.InArgument<string>();
-            __UiPathEventObjectIdDefaultValue.Expression = null;
-            __UiPathEventObjectIdDefaultValue.EvaluationOrder = -1;
-            UiPathEventObjectId = __UiPathEventObjectIdDefaultValue;
+            UiPathEventObjectId = new System.Activities.InArgument<string>() { Expression = null, EvaluationOrder = -1 };
             // The extra event data defaults to an empty argument; when present it is a single
             // string, and any parsing of it happens inside the body, not here.
-            System.Activities.InArgument<string> __UiPathAdditionalEventDataDefaultValue = new System.Activities.InArgument<string>();
-            __UiPathAdditionalEventDataDefaultValue.Expression = null;
-            __UiPathAdditionalEventDataDefaultValue.EvaluationOrder = -1;
-            UiPathAdditionalEventData = __UiPathAdditionalEventDataDefaultValue;
+            UiPathAdditionalEventData = new System.Activities.InArgument<string>() { Expression = null, EvaluationOrder = -1 };
             // Registers the namespaces that expression text in the workflow body may use without
             // qualifying type names. Several entries appear twice; registration takes the list as
             // given, and removing one namespace that an expression relies on makes that expression

@@ -103,20 +103,19 @@ namespace _brirotix_AP_InvoiceProcessing
             // never leak into the constructor map and rebuilding does not hit duplicate keys from
             // a previous run.
             this.IdRefDictionary = new System.Collections.Generic.Dictionary<object, string>(this.ConstructorIdRefDictionary);
-            System.Activities.Statements.Sequence n1 = new System.Activities.Statements.Sequence();
-            System.Collections.ObjectModel.Collection<System.Activities.Activity> n0 = n1.Activities;
-            System.Activities.Statements.Delay n4 = new System.Activities.Statements.Delay();
-            n4.Duration = new System.Activities.InArgument<System.TimeSpan>() {
+            System.Activities.Statements.Sequence sequence = new System.Activities.Statements.Sequence();
+            System.Activities.Statements.Delay delay = new System.Activities.Statements.Delay();
+            delay.Duration = new System.Activities.InArgument<System.TimeSpan>() {
                         Expression = new System.Activities.Expressions.Literal<System.TimeSpan>() {
                             Value = ((System.TimeSpan)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.TimeSpan)).ConvertFrom("00:00:30"))), Result = null, DisplayName = "Literal<TimeSpan>"}, EvaluationOrder = -1};
-            n4.DisplayName = "Delay";
+            delay.DisplayName = "Delay";
             // Init records the node under its ID before it is added; each node instance may be
             // registered only once, since Dictionary.Add throws on a duplicate key.
-            n0.Add(((System.Activities.Statements.Delay)(this.Init(n4, "Delay_1"))));
-            n1.DisplayName = "ProcessPayment";
+            sequence.Activities.Add(((System.Activities.Statements.Delay)(this.Init(delay, "Delay_1"))));
+            sequence.DisplayName = "ProcessPayment";
             // The outer sequence is registered last, after its child, and is the single root
             // activity returned as the implementation.
-            return ((System.Activities.Statements.Sequence)(this.Init(n1, "Sequence_1")));
+            return ((System.Activities.Statements.Sequence)(this.Init(sequence, "Sequence_1")));
         }
 
 

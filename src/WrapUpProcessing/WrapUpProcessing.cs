@@ -110,11 +110,10 @@ namespace _brirotix_AP_InvoiceProcessing
             // added while building never leak back into the constructor map, and every call gets a
             // fresh dictionary.
             this.IdRefDictionary = new Dictionary<object, string>(this.ConstructorIdRefDictionary);
-            System.String displayName = "WrapUpProcessing";
             System.Activities.Statements.Sequence node = new System.Activities.Statements.Sequence() {
-                    DisplayName = displayName};
-            // "Sequence_1" ties the runtime node to its id in the workflow definition; it must
-            // stay unique within one build.
+                    DisplayName = "WrapUpProcessing"};
+            // "Sequence_1" ties the runtime node to its id in the workflow definition; the node
+            // may be registered only once per build.
             return (System.Activities.Statements.Sequence)this.Init(node, "Sequence_1");
         }
 
