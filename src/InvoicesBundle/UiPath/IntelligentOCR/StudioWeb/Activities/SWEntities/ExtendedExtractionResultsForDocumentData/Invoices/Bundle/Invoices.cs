@@ -108,7 +108,7 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtracti
             }
             // The arguments carry both the property name and the old/new tuple. Handlers that only
             // read PropertyName keep working as with plain PropertyChangingEventArgs.
-            this.PropertyChanging(this, new PropertyChangingEventArgs_bce574d32a4845c4b02032e8f265cf76(propertyName, tuple));
+            this.PropertyChanging(this, new PropertyValueChangingEventArgs(propertyName, tuple));
         }
         
         [global::System.CodeDom.Compiler.GeneratedCodeAttribute("System.ComponentModel.Design.Serialization.CodeDomSerializer", "17.0.2.0")]
@@ -125,7 +125,7 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtracti
             }
             // Raised with the same tuple instance the changing notification received, which makes
             // old and new values comparable across the pair.
-            this.PropertyChanged(this, new PropertyChangedEventArgs_bce574d32a4845c4b02032e8f265cf76(propertyName, tuple));
+            this.PropertyChanged(this, new PropertyValueChangedEventArgs(propertyName, tuple));
         }
         
         /// <summary>
@@ -614,7 +614,7 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtracti
     /// interface.
     /// </summary>
     [global::System.CodeDom.Compiler.GeneratedCodeAttribute("System.ComponentModel.Design.Serialization.CodeDomSerializer", "17.0.2.0")]
-    internal class PropertyChangingEventArgs_bce574d32a4845c4b02032e8f265cf76 : global::System.ComponentModel.PropertyChangingEventArgs, global::System.Runtime.CompilerServices.ITuple {
+    internal class PropertyValueChangingEventArgs : global::System.ComponentModel.PropertyChangingEventArgs, global::System.Runtime.CompilerServices.ITuple {
         /// <summary>
         /// Stored without a null check. The setters in this file always pass a two-element
         /// Tuple&lt;object, object&gt;, but a null tuple would make the indexer and Length throw
@@ -641,7 +641,7 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtracti
         /// reads exactly the literal the setter supplied.
         /// </summary>
         [global::System.CodeDom.Compiler.GeneratedCodeAttribute("System.ComponentModel.Design.Serialization.CodeDomSerializer", "17.0.2.0")]
-        public PropertyChangingEventArgs_bce574d32a4845c4b02032e8f265cf76(string propertyName, global::System.Runtime.CompilerServices.ITuple tuple) : 
+        public PropertyValueChangingEventArgs(string propertyName, global::System.Runtime.CompilerServices.ITuple tuple) : 
                 base(propertyName) {
             this._tuple = tuple;
         }
@@ -653,7 +653,7 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtracti
     /// outside the assembly reach them only through ITuple, because this type is internal.
     /// </summary>
     [global::System.CodeDom.Compiler.GeneratedCodeAttribute("System.ComponentModel.Design.Serialization.CodeDomSerializer", "17.0.2.0")]
-    internal class PropertyChangedEventArgs_bce574d32a4845c4b02032e8f265cf76 : global::System.ComponentModel.PropertyChangedEventArgs, global::System.Runtime.CompilerServices.ITuple {
+    internal class PropertyValueChangedEventArgs : global::System.ComponentModel.PropertyChangedEventArgs, global::System.Runtime.CompilerServices.ITuple {
         private readonly global::System.Runtime.CompilerServices.ITuple _tuple;
         
         [global::System.CodeDom.Compiler.GeneratedCodeAttribute("System.ComponentModel.Design.Serialization.CodeDomSerializer", "17.0.2.0")]
@@ -675,7 +675,7 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtracti
         /// kept for ITuple access.
         /// </summary>
         [global::System.CodeDom.Compiler.GeneratedCodeAttribute("System.ComponentModel.Design.Serialization.CodeDomSerializer", "17.0.2.0")]
-        public PropertyChangedEventArgs_bce574d32a4845c4b02032e8f265cf76(string propertyName, global::System.Runtime.CompilerServices.ITuple tuple) : 
+        public PropertyValueChangedEventArgs(string propertyName, global::System.Runtime.CompilerServices.ITuple tuple) : 
                 base(propertyName) {
             this._tuple = tuple;
         }

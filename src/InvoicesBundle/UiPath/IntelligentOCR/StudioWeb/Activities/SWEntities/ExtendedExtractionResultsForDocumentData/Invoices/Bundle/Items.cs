@@ -20,17 +20,17 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtracti
         /// </summary>
         protected virtual void OnPropertyChanging(string propertyName, System.Runtime.CompilerServices.ITuple tuple) {
             // With no subscribers, no event args are allocated and the call returns at once.
-            if ((object)PropertyChanging == null) {
+            if (PropertyChanging == null) {
                 return;
             }
-            PropertyChanging.Invoke((object)this, (System.ComponentModel.PropertyChangingEventArgs)new PropertyChangingEventArgs_bce574d32a4845c4b02032e8f265cf76(propertyName, tuple));
+            PropertyChanging.Invoke(this, new PropertyValueChangingEventArgs(propertyName, tuple));
         }
         public event System.ComponentModel.PropertyChangedEventHandler PropertyChanged;
         protected virtual void OnPropertyChanged(string propertyName, System.Runtime.CompilerServices.ITuple tuple) {
-            if ((object)PropertyChanged == null) {
+            if (PropertyChanged == null) {
                 return;
             }
-            PropertyChanged.Invoke((object)this, (System.ComponentModel.PropertyChangedEventArgs)new PropertyChangedEventArgs_bce574d32a4845c4b02032e8f265cf76(propertyName, tuple));
+            PropertyChanged.Invoke(this, new PropertyValueChangedEventArgs(propertyName, tuple));
         }
         public UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.ExtractedFieldNoMultivalues<string> ItemsDescriptions {
             get {
@@ -45,7 +45,7 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtracti
                 }
                 // Captured before the field is overwritten, so the old value survives into both
                 // events. One tuple instance is shared by PropertyChanging and PropertyChanged.
-                System.Tuple<object, object> values = new System.Tuple<object, object>((object)_fldItemsDescriptions, (object)value);
+                System.Tuple<object, object> values = new System.Tuple<object, object>(_fldItemsDescriptions, value);
                 // Raised while the field still holds the old value, so a handler that reads the
                 // property here sees the value about to be replaced.
                 OnPropertyChanging("ItemsDescriptions", values);
@@ -66,7 +66,7 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtracti
                 if (System.Collections.Generic.EqualityComparer<UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.ExtractedFieldNoMultivalues<System.Nullable<double>>>.Default.Equals(_fldItemsQuantities, value)) {
                     return;
                 }
-                System.Tuple<object, object> values = new System.Tuple<object, object>((object)_fldItemsQuantities, (object)value);
+                System.Tuple<object, object> values = new System.Tuple<object, object>(_fldItemsQuantities, value);
                 OnPropertyChanging("ItemsQuantities", values);
                 _fldItemsQuantities = value;
                 OnPropertyChanged("ItemsQuantities", values);
@@ -80,7 +80,7 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtracti
                 if (System.Collections.Generic.EqualityComparer<UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.ExtractedFieldNoMultivalues<System.Nullable<double>>>.Default.Equals(_fldItemsUnitPrices, value)) {
                     return;
                 }
-                System.Tuple<object, object> values = new System.Tuple<object, object>((object)_fldItemsUnitPrices, (object)value);
+                System.Tuple<object, object> values = new System.Tuple<object, object>(_fldItemsUnitPrices, value);
                 OnPropertyChanging("ItemsUnitPrices", values);
                 _fldItemsUnitPrices = value;
                 OnPropertyChanged("ItemsUnitPrices", values);
@@ -94,7 +94,7 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtracti
                 if (System.Collections.Generic.EqualityComparer<UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.ExtractedFieldNoMultivalues<System.Nullable<double>>>.Default.Equals(_fldItemsLineAmounts, value)) {
                     return;
                 }
-                System.Tuple<object, object> values = new System.Tuple<object, object>((object)_fldItemsLineAmounts, (object)value);
+                System.Tuple<object, object> values = new System.Tuple<object, object>(_fldItemsLineAmounts, value);
                 OnPropertyChanging("ItemsLineAmounts", values);
                 _fldItemsLineAmounts = value;
                 OnPropertyChanged("ItemsLineAmounts", values);
@@ -108,7 +108,7 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtracti
                 if (System.Collections.Generic.EqualityComparer<UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.ExtractedFieldNoMultivalues<string>>.Default.Equals(_fldItemsCustomerPurchaseOrderNumbers, value)) {
                     return;
                 }
-                System.Tuple<object, object> values = new System.Tuple<object, object>((object)_fldItemsCustomerPurchaseOrderNumbers, (object)value);
+                System.Tuple<object, object> values = new System.Tuple<object, object>(_fldItemsCustomerPurchaseOrderNumbers, value);
                 OnPropertyChanging("ItemsCustomerPurchaseOrderNumbers", values);
                 _fldItemsCustomerPurchaseOrderNumbers = value;
                 OnPropertyChanged("ItemsCustomerPurchaseOrderNumbers", values);
@@ -122,7 +122,7 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtracti
                 if (System.Collections.Generic.EqualityComparer<UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.ExtractedFieldNoMultivalues<string>>.Default.Equals(_fldItemsLineNumbers, value)) {
                     return;
                 }
-                System.Tuple<object, object> values = new System.Tuple<object, object>((object)_fldItemsLineNumbers, (object)value);
+                System.Tuple<object, object> values = new System.Tuple<object, object>(_fldItemsLineNumbers, value);
                 OnPropertyChanging("ItemsLineNumbers", values);
                 _fldItemsLineNumbers = value;
                 OnPropertyChanged("ItemsLineNumbers", values);
@@ -136,7 +136,7 @@ namespace UiPath.IntelligentOCR.StudioWeb.Activities.SWEntities.ExtendedExtracti
                 if (System.Collections.Generic.EqualityComparer<UiPath.IntelligentOCR.StudioWeb.Activities.DataExtraction.ExtractedFieldNoMultivalues<string>>.Default.Equals(_fldItemsPartNumber, value)) {
                     return;
                 }
-                System.Tuple<object, object> values = new System.Tuple<object, object>((object)_fldItemsPartNumber, (object)value);
+                System.Tuple<object, object> values = new System.Tuple<object, object>(_fldItemsPartNumber, value);
                 OnPropertyChanging("ItemsPartNumber", values);
                 _fldItemsPartNumber = value;
                 OnPropertyChanged("ItemsPartNumber", values);
