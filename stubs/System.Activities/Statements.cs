@@ -56,10 +56,7 @@ namespace System.Activities.Statements
             Thread.Sleep(Duration.Get(context));
         }
     }
-}
 
-namespace System.Activities.Statements
-{
     /// <summary>Prints its text as a line of the run's output.</summary>
     public sealed class WriteLine : Activity
     {
