@@ -338,8 +338,8 @@ namespace _brirotix_AP_InvoiceProcessing
             // cannot hit a duplicate-key exception.
             this.IdRefDictionary = new Dictionary<object, string>(ConstructorIdRefDictionary);
             // The tree is built fresh on every call and each node is registered under a fixed id
-            // such as "If_1" or "Assign_2". Those ids must stay unique within one build, because
-            // Init adds them to a Dictionary and a repeated key throws.
+            // such as "If_1" or "Assign_2". Init keys its Dictionary on the node, so each node
+            // may be registered only once per build; a repeated node throws.
             return (System.Activities.Activity)this.Init(
                 new System.Activities.Statements.Sequence
                 {

@@ -582,7 +582,8 @@ Implements ICompiledExpressionRoot
 
             Public Sub ValueType___Expr1Set(value As IDocumentData(Of Invoices))
                 ' The set is wrapped in this order: GetValueTypeValues first, then the assignment,
-                ' then SetValueTypeValues. The write is made only after that last call.
+                ' then SetValueTypeValues. The assignment writes the location itself, before
+                ' that last call.
                 MyBase.GetValueTypeValues()
                 __Expr1Set(value)
                 MyBase.SetValueTypeValues()

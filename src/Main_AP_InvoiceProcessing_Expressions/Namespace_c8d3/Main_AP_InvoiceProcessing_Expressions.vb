@@ -778,8 +778,7 @@ Partial Public Class Main_AP_InvoiceProcessing_Expressions
         End If
         If (expressionId = 16) Then
             ' Ids 16 to 21 use the TypedDataContext4 pair. The read-only form is in slot 4, and
-            ' the writable form is in slot 5. Unlike the other pairs, the read-only form of this
-            ' class takes the lower slot.
+            ' the writable form is in slot 5.
             Dim cachedCompiledDataContext As System.Activities.XamlIntegration.CompiledDataContext() = Main_AP_InvoiceProcessing_Expressions_TypedDataContext4_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 22)
             If (cachedCompiledDataContext(4) Is Nothing) Then
                 cachedCompiledDataContext(4) = New Main_AP_InvoiceProcessing_Expressions_TypedDataContext4_ForReadOnly(locations, activityContext, true)
@@ -1569,8 +1568,8 @@ Partial Public Class Main_AP_InvoiceProcessing_Expressions
             Dim c43 As Namespace_c8d3.Main_AP_InvoiceProcessing_Expressions.Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly = New Namespace_c8d3.Main_AP_InvoiceProcessing_Expressions.Main_AP_InvoiceProcessing_Expressions_TypedDataContext2_ForReadOnly(locations, true)
             Return c43.ValueType___Expr41Get()
         End If
-        ' Context 7 is used by ids 42 to 45 and again by id 61. It is the only numbered context
-        ' here with no ExternalTaskData slot. Id 43 is its one writable slot, of type String.
+        ' Context 7 is used by ids 42 to 45 and again by id 61. Id 43 is its one writable slot,
+        ' of type String.
         If (expressionId = 42) Then
             Dim c44 As Namespace_c8d3.Main_AP_InvoiceProcessing_Expressions.Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly = New Namespace_c8d3.Main_AP_InvoiceProcessing_Expressions.Main_AP_InvoiceProcessing_Expressions_TypedDataContext7_ForReadOnly(locations, true)
             Return c44.ValueType___Expr42Get()
@@ -2483,7 +2482,7 @@ Partial Public Class Main_AP_InvoiceProcessing_Expressions
 
     ''' <summary>
     ''' Typed read/write context for the invoice workflow's own variables. These occupy slots 5 to
-    ''' 25 after the five trigger event slots of the base. Properties read and write through
+    ''' 26 after the five trigger event slots of the base. Properties read and write through
     ''' GetVariableValue and SetVariableValue at a fixed index plus locationsOffset. The numbered
     ''' __Expr members expose single expressions to the compiled expression root.
     ''' </summary>
